@@ -1,0 +1,4 @@
+Partial Class GrTHyji
+    Inherits System.Windows.Forms.Form
+
+End Class

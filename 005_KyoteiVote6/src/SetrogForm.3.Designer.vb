@@ -1,0 +1,4 @@
+Partial Class SetrogForm
+    Inherits System.Windows.Forms.Form
+
+End Class
