@@ -9,12 +9,6 @@ Partial Public Class Bangumi
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Ansi makes each string go to the DLL converted to the system ANSI code page, so command text
-    ''' with characters outside that code page will not reach the archiver unchanged.
-    ''' </summary>
-    Private Declare Ansi Function Unlha Lib "unlha32.dll" (ByVal hWindows As IntPtr, ByRef CmdLine As String, ByRef Console As String, ByVal size As Integer) As Integer
-
-    ''' <summary>
     ''' InitializeComponent must run first, because every control field below stays Nothing until it
     ''' is assigned there.
     ''' </summary>

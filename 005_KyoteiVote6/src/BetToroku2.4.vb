@@ -204,11 +204,11 @@ Partial Public Class BetToroku2
                         If Val(InStr(S4(Gp), "-")) = 0 Then
                             If Trim(s) <> "" And Val(InStr(S3, "人気")) = 0 And
                            Val(InStr(S3, "2連")) > 0 Then
-                                S4(Gp) = Left(Trim(s), 1) & "-" & Right(Trim(s), 1)
+                                S4(Gp) = Strings.Left(Trim(s), 1) & "-" & Strings.Right(Trim(s), 1)
                             End If
                             If Trim(s) <> "" And Val(InStr(S3, "人気")) = 0 And
                            Val(InStr(S3, "3連")) > 0 Then
-                                S4(Gp) = Left(Trim(s), 1) & "-" & Mid(Trim(s), 2, 1) & "-" & Mid(Trim(s), 3, 1)
+                                S4(Gp) = Strings.Left(Trim(s), 1) & "-" & Mid(Trim(s), 2, 1) & "-" & Mid(Trim(s), 3, 1)
                             End If
                         End If
                         Gp = Gp + 1
@@ -219,7 +219,7 @@ Partial Public Class BetToroku2
                 ' race. For example, "05 多摩川" with "12R" gives "0512", which is compared against
                 ' SubItems(1) of the programme list. The first match supplies the start time from
                 ' SubItems(5).
-                s = Trim(Left(S1, 2)) & Trim(Left(S2, 2))
+                s = Trim(Strings.Left(S1, 2)) & Trim(Strings.Left(S2, 2))
 
                 For Each itmn As ListViewItem In MainTop.ListView1.Items
                     If Trim(s) = Trim(itmn.SubItems(1).Text) Then
@@ -417,11 +417,11 @@ Partial Public Class BetToroku2
                         If Val(InStr(S4(Gp), "-")) = 0 Then
                             If Trim(s) <> "" And Val(InStr(S3, "人気")) = 0 And
                                     Val(InStr(S3, "2連")) > 0 Then
-                                S4(Gp) = Left(Trim(s), 1) & "-" & Right(Trim(s), 1)
+                                S4(Gp) = Strings.Left(Trim(s), 1) & "-" & Strings.Right(Trim(s), 1)
                             End If
                             If Trim(s) <> "" And Val(InStr(S3, "人気")) = 0 And
                                     Val(InStr(S3, "3連")) > 0 Then
-                                S4(Gp) = Left(Trim(s), 1) & "-" & Mid(Trim(s), 2, 1) & "-" & Mid(Trim(s), 3, 1)
+                                S4(Gp) = Strings.Left(Trim(s), 1) & "-" & Mid(Trim(s), 2, 1) & "-" & Mid(Trim(s), 3, 1)
                             End If
                         End If
                         Gp = Gp + 1
@@ -436,7 +436,7 @@ Partial Public Class BetToroku2
         Val(InStr(s, "GR")) > 0 Then Cvete = Mid(Trim(s), 3, 2)
                     End If
                 Next
-                s = Trim(Left(S1, 2)) & Trim(Left(S2, 2))
+                s = Trim(Strings.Left(S1, 2)) & Trim(Strings.Left(S2, 2))
 
                 For Each itmn As ListViewItem In MainTop.ListView1.Items
                     If Trim(s) = Trim(itmn.SubItems(1).Text) Then

@@ -86,41 +86,41 @@ Partial Public Class GrTHyji
                     ' from non-numeric text. Such a record still goes into the list and can still
                     ' count toward the overall totals. Counted records set Hazure.jpg here as the
                     ' base image for their race.
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 1 Then PictureBox1.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 2 Then PictureBox2.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 3 Then PictureBox3.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 4 Then PictureBox4.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 5 Then PictureBox5.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 6 Then PictureBox6.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 7 Then PictureBox7.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 8 Then PictureBox8.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 9 Then PictureBox9.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 10 Then PictureBox10.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 11 Then PictureBox11.ImageLocation = Application.StartupPath & "\Hazure.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 12 Then PictureBox12.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 1 Then PictureBox1.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 2 Then PictureBox2.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 3 Then PictureBox3.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 4 Then PictureBox4.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 5 Then PictureBox5.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 6 Then PictureBox6.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 7 Then PictureBox7.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 8 Then PictureBox8.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 9 Then PictureBox9.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 10 Then PictureBox10.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 11 Then PictureBox11.ImageLocation = Application.StartupPath & "\Hazure.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 12 Then PictureBox12.ImageLocation = Application.StartupPath & "\Hazure.jpg"
 
                 Else
                     ' Every record not counted above sets its race to Misyri.jpg as the base
                     ' image. This includes 不的中投票 records.
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 1 Then PictureBox1.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 2 Then PictureBox2.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 3 Then PictureBox3.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 4 Then PictureBox4.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 5 Then PictureBox5.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 6 Then PictureBox6.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 7 Then PictureBox7.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 8 Then PictureBox8.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 9 Then PictureBox9.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 10 Then PictureBox10.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 11 Then PictureBox11.ImageLocation = Application.StartupPath & "\Misyri.jpg"
-                    If Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 12 Then PictureBox12.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 1 Then PictureBox1.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 2 Then PictureBox2.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 3 Then PictureBox3.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 4 Then PictureBox4.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 5 Then PictureBox5.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 6 Then PictureBox6.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 7 Then PictureBox7.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 8 Then PictureBox8.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 9 Then PictureBox9.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 10 Then PictureBox10.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 11 Then PictureBox11.ImageLocation = Application.StartupPath & "\Misyri.jpg"
+                    If Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 12 Then PictureBox12.ImageLocation = Application.StartupPath & "\Misyri.jpg"
                 End If
 
                 ' The empty branch leaves 不的中投票 records out of the race totals and the status
                 ' pictures. Every other record goes into its race totals, not only those counted
                 ' at the top. So the twelve race sums need not add up to THvote1 and THvote2.
                 If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "不的中投票")) > 0 Then
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 1 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 1 Then
                     ' Totals are kept as plain digit strings and read back with Val, which stops
                     ' at the first comma. Writing them with thousands separators would cut the
                     ' next sum short.
@@ -138,7 +138,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox1.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox1.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox1.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 2 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 2 Then
                     THK1_2.Text = Val(THK1_2.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_2.Text = Val(THM1_2.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_2.Text = Val(THM1_2.Text) - Val(THK1_2.Text)
@@ -147,7 +147,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox2.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox2.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox2.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 3 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 3 Then
                     THK1_3.Text = Val(THK1_3.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_3.Text = Val(THM1_3.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_3.Text = Val(THM1_3.Text) - Val(THK1_3.Text)
@@ -156,7 +156,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox3.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox3.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox3.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 4 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 4 Then
                     THK1_4.Text = Val(THK1_4.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_4.Text = Val(THM1_4.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_4.Text = Val(THM1_4.Text) - Val(THK1_4.Text)
@@ -165,7 +165,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox4.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox4.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox4.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 5 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 5 Then
                     THK1_5.Text = Val(THK1_5.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_5.Text = Val(THM1_5.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_5.Text = Val(THM1_5.Text) - Val(THK1_5.Text)
@@ -174,7 +174,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox5.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox5.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox5.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 6 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 6 Then
                     THK1_6.Text = Val(THK1_6.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_6.Text = Val(THM1_6.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_6.Text = Val(THM1_6.Text) - Val(THK1_6.Text)
@@ -183,7 +183,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox6.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox6.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox6.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 7 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 7 Then
                     THK1_7.Text = Val(THK1_7.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_7.Text = Val(THM1_7.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_7.Text = Val(THM1_7.Text) - Val(THK1_7.Text)
@@ -192,7 +192,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox7.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox7.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox7.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 8 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 8 Then
                     THK1_8.Text = Val(THK1_8.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_8.Text = Val(THM1_8.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_8.Text = Val(THM1_8.Text) - Val(THK1_8.Text)
@@ -201,7 +201,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox8.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox8.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox8.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 9 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 9 Then
                     THK1_9.Text = Val(THK1_9.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_9.Text = Val(THM1_9.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_9.Text = Val(THM1_9.Text) - Val(THK1_9.Text)
@@ -210,7 +210,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox9.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox9.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox9.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 10 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 10 Then
                     THK1_10.Text = Val(THK1_10.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_10.Text = Val(THM1_10.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_10.Text = Val(THM1_10.Text) - Val(THK1_10.Text)
@@ -219,7 +219,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox10.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox10.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox10.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 11 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 11 Then
                     THK1_11.Text = Val(THK1_11.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_11.Text = Val(THM1_11.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_11.Text = Val(THM1_11.Text) - Val(THK1_11.Text)
@@ -228,7 +228,7 @@ Partial Public Class GrTHyji
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "見送")) > 0 Then PictureBox11.ImageLocation = Application.StartupPath & "\Skip.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "失敗")) > 0 Then PictureBox11.ImageLocation = Application.StartupPath & "\NG.jpg"
                     If Val(InStr(ListView1.Items(vi).SubItems(8).Text, "成績")) > 0 Then PictureBox11.ImageLocation = Application.StartupPath & "\Skip.jpg"
-                ElseIf Val(Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 12 Then
+                ElseIf Val(Strings.Left(Trim(ListView1.Items(vi).SubItems(3).Text), 2)) = 12 Then
                     THK1_12.Text = Val(THK1_12.Text) + Val(ListView1.Items(vi).SubItems(7).Text) * 100
                     THM1_12.Text = Val(THM1_12.Text) + Val(ListView1.Items(vi).SubItems(10).Text)
                     THR1_12.Text = Val(THM1_12.Text) - Val(THK1_12.Text)

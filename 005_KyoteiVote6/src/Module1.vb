@@ -4,6 +4,14 @@
 ''' renaming a field here touches every caller.
 ''' </summary>
 Module Module1
+    ' The settings file BetToroku2 and BetToroku3 keep their options in (Drv\Vote6\KyoteiVote6.ini).
+    Public iniFileName As String
+    ' The file type last chosen in BetToroku2's import dialog.
+    Public sFilterIndex As Integer = 1
+
+    Public Declare Function GetPrivateProfileString Lib "kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+    Public Declare Function WritePrivateProfileString Lib "kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
+
     ''' <summary>
     ''' Race record with one slot per bet line. The order and width of every field form the layout,
     ''' so inserting, removing or resizing a field moves every later field. Data written with the
@@ -170,6 +178,12 @@ Module Module1
     Structure BanOdssClass
         <VBFixedArray(50)> <VBFixedString(15)> Public cMaisOdds() As String
         <VBFixedArray(50)> <VBFixedString(15)> Public cMaisOdds2() As String
+        Public Online() As String
+        Public Online2() As String
+        Public SKaime() As String
+        Public PlayerName() As String
+        Public PlayerNo() As String
+        Public HitWeight() As String
     End Structure
     ''' <summary>
     ''' Every field is 10 characters wide except sTitol, which is 30. That makes 160 characters per

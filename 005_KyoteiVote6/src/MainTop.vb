@@ -1,0 +1,3 @@
+Public Class MainTop
+
+End Class
