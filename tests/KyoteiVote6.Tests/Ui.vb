@@ -18,7 +18,9 @@ Public Module Ui
     Public Sub Answer(result As DialogResult)
         answerWith = result
         Seen.Clear()
-        If answerer Is Nothing Then answerer = New Timer With {.Interval = 100}
+        answerer?.Stop()
+        ' A new timer each time: it ticks in the message loop of the thread that asks.
+        answerer = New Timer With {.Interval = 100}
         answerer.Start()
     End Sub
 
