@@ -87,8 +87,8 @@ Public Class EGForm
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        Button1.Enabled = False
-        Button2.Enabled = True
+        Button7.Enabled = False
+        Button6.Enabled = True
         Label3.Visible = True
         Label4.Visible = True
         ProgressBar1.Visible = True
@@ -143,7 +143,7 @@ Public Class EGForm
         End If
 
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button6.Click
         If downloadClient IsNot Nothing Then
             downloadClient.CancelAsync()
         End If
@@ -200,8 +200,8 @@ Public Class EGForm
             'フォームを閉じる
             Me.Close()
         End If
-        Button1.Enabled = True
-        Button2.Enabled = False
+        Button7.Enabled = True
+        Button6.Enabled = False
     End Sub
 
    
