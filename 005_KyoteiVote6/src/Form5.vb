@@ -38,7 +38,7 @@ Public Class Form5
 
     Private Sub Label3_TextChanged(sender As Object, e As EventArgs) Handles Label3.TextChanged
         If Val(Label3.Text) = 2 Then
-            If Val(InStr(TextBox1.Text, "Google Chrome")) > 0 Then
+            If Val(InStr(1, TextBox1.Text, "Google Chrome", CompareMethod.Text)) > 0 Then
                 Me.Close()
             Else
                 Me.WindowState = FormWindowState.Normal
