@@ -24,6 +24,7 @@ if ! grep -qs WebStandIn "/proc/$VOTE6_WEBPID/cmdline"; then
   until V6_PORT=$(head -1 "$V6_STATE.log" | grep -x '[0-9]*'); [ -n "$V6_PORT" ]; do kill -0 $VOTE6_WEBPID || return 1; sleep 0.2; done
   echo "$VOTE6_WEBPID $V6_PORT" > "$V6_STATE"
 fi
-export VOTE6_WEBPID LANG=ja_JP.UTF-8 MONO_IOMAP=all LD_LIBRARY_PATH=$V6_REPO/stubs/native/build
+# MONO_REGISTRY_PATH: HKLM in $HOME's registry too, not /etc/mono/registry.
+export VOTE6_WEBPID LANG=ja_JP.UTF-8 MONO_IOMAP=all LD_LIBRARY_PATH=$V6_REPO/stubs/native/build MONO_REGISTRY_PATH=$HOME/.mono/registry
 export http_proxy=http://127.0.0.1:$V6_PORT https_proxy=http://127.0.0.1:$V6_PORT
 export HTTP_PROXY=$http_proxy HTTPS_PROXY=$http_proxy no_proxy=localhost,127.0.0.1 NO_PROXY=localhost,127.0.0.1

@@ -1,0 +1,132 @@
+Imports KyoteiVote6
+Imports Microsoft.Win32
+
+' The browser check and driver downloads (Form5, FirefoxForm, EGForm, WebDR, Win7DR), opened as MainTop opens them.
+Public Class DriverTests
+    ReadOnly top As MainTop = KyoteiVote6.My.MyProject.Forms.MainTop
+    ReadOnly bits As String = If(Environment.Is64BitOperatingSystem, "64", "32")
+    Const Browsers As String = "SOFTWARE\Clients\StartMenuInternet\"
+
+    Sub New()
+        top.ComboBox62.SelectedIndex = -1
+        Ui.Answer(DialogResult.OK)
+    End Sub
+
+    ' Pumps messages until done() holds (at most 20 s).
+    Friend Shared Sub WaitFor(done As Func(Of Boolean))
+        Dim until = Date.Now.AddSeconds(20)
+        Do While Not done() AndAlso Date.Now < until
+            Ui.Pump(100)
+        Loop
+    End Sub
+
+    ' A zip holding the named entries, each with its own name as content.
+    Private Shared Function Zip(ParamArray entries As String()) As Byte()
+        Dim dir = Path.Combine(Path.GetTempPath(), "v6zip")
+        If Directory.Exists(dir) Then Directory.Delete(dir, True)
+        For Each e In entries
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(dir, "in", e)))
+            File.WriteAllText(Path.Combine(dir, "in", e), e)
+        Next
+        IO.Compression.ZipFile.CreateFromDirectory(Path.Combine(dir, "in"), Path.Combine(dir, "a.zip"))
+        Return File.ReadAllBytes(Path.Combine(dir, "a.zip"))
+    End Function
+
+    Private Function Beside(name As String) As Boolean
+        Return File.Exists(Path.Combine(Application.StartupPath, name))
+    End Function
+
+    Private Function Browser(hasChrome As Boolean) As Form5
+        Registry.LocalMachine.CreateSubKey(Browsers & "Microsoft Edge").Close()
+        If hasChrome Then Registry.LocalMachine.CreateSubKey(Browsers & "Google Chrome").Close() Else Registry.LocalMachine.DeleteSubKeyTree(Browsers & "Google Chrome", False)
+        Dim f As New Form5
+        f.Show()
+        f.Label3.Text = 2
+        Return f
+    End Function
+
+    <Fact>
+    Sub ChromeInstalledClosesTheCheck()
+        Assert.True(Browser(True).IsDisposed)
+    End Sub
+
+    <Fact>
+    Sub NoChromeAsksAndFallsBackToEdge()
+        Dim f = Browser(False)
+        Assert.Equal(FormWindowState.Normal, f.WindowState)
+        f.Button2.PerformClick()
+        Assert.True(f.IsDisposed)
+        Assert.Equal("4.Microsoft Edge", top.ComboBox62.Text)
+    End Sub
+
+    <Fact>
+    Sub FirefoxDriverIsInstalledAndItsVersionKept()
+        top.TextBox105.Text = "0.34.0"
+        Ui.Serve("github.com", "mozilla/geckodriver/releases/download/v0.34.0/geckodriver-v0.34.0-win" & bits & ".zip", Zip("geckodriver.exe"))
+        top.FirefoxFormMenu.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of FirefoxForm).Single()
+        f.Button1.PerformClick()
+        WaitFor(Function() f.IsDisposed)
+        Assert.True(Beside("geckodriver.exe"))
+        Assert.Equal("0.34.0", top.TextBox104.Text)
+        Assert.Equal("3.Firefox", top.ComboBox62.Text)
+    End Sub
+
+    Private Function Edge(installed As String) As EGForm
+        Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Microsoft\Edge\BLBeacon", "Version", "120.0.2210.91")
+        Ui.Serve("developer.microsoft.com", "ja-jp/microsoft-edge/tools/webdriver/index.html", Text.Encoding.ASCII.GetBytes("<td>Version: 120.0.2210.91: x64</td>"))
+        top.TextBox99.Text = installed
+        top.EGFormMenu.PerformClick()
+        Return Application.OpenForms.OfType(Of EGForm).Single()
+    End Function
+
+    <Fact>
+    Sub EdgeDriverUpdateIsInstalledAndItsVersionKept()
+        Ui.Serve("msedgedriver.azureedge.net", "120.0.2210.91/edgedriver_win" & bits & ".zip", Zip("msedgedriver.exe", "Driver_Notes/credits.html"))
+        Dim f = Edge("119.0.2151.97")
+        Assert.Equal("120.0.2210.91", f.TextBox1.Text)
+        Assert.False(f.Label9.Visible)
+        f.Button7.PerformClick()
+        WaitFor(Function() f.IsDisposed)
+        Assert.True(Beside("msedgedriver.exe"))
+        Assert.Equal("120.0.2210.91", top.TextBox99.Text)
+        Assert.Equal("4.Microsoft Edge", top.ComboBox62.Text)
+    End Sub
+
+    <Fact>
+    Sub EdgeDriverDownloadCanBeCancelled()
+        Ui.Serve("msedgedriver.azureedge.net", "120.0.2210.91/edgedriver_win" & bits & ".zip", New Byte(20000000) {})
+        Dim f = Edge("120.0.2210.91")
+        Assert.True(f.Label9.Visible)
+        f.Button7.PerformClick()
+        f.Button6.PerformClick()
+        WaitFor(Function() f.IsDisposed)
+        Assert.True(f.IsDisposed)
+        Assert.False(Beside("msedgedriver.exe"))
+    End Sub
+
+    <Fact>
+    Sub WebDriverIsTakenFromTheNuGetPackage()
+        Ui.Serve("www.nuget.org", "api/v2/package/Selenium.WebDriver/index.html", Zip("lib/netstandard2.0/WebDriver.dll", "Selenium.WebDriver.nuspec"))
+        top.WebDRMenu.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of WebDR).Single()
+        f.Button1.PerformClick()
+        WaitFor(Function() f.IsDisposed)
+        Assert.True(Beside("WebDriver.dll"))
+        Assert.Equal("4.Microsoft Edge", top.ComboBox62.Text)
+    End Sub
+
+    <Fact>
+    Sub Windows7DriversAreUnpackedBesideTheProgram()
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "v6w7")).FullName
+        File.WriteAllText(Path.Combine(dir, "WebDriver.dll"), "dll")
+        File.WriteAllText(Path.Combine(dir, "msedgedriver.exe"), "exe")
+        Ui.Serve("files.example", "drivers/Windows7DR" & bits & ".lzh", Ui.Lzh(Path.Combine(dir, "WebDriver.dll"), Path.Combine(dir, "msedgedriver.exe")))
+        top.Win7DRMenu.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of Win7DR).Single()
+        f.Button1.PerformClick()
+        WaitFor(Function() f.IsDisposed)
+        Assert.True(Beside("WebDriver.dll") And Beside("msedgedriver.exe"))
+        Assert.Equal("4.Microsoft Edge", top.ComboBox62.Text)
+    End Sub
+End Class
