@@ -632,9 +632,9 @@ Partial Public Class Bangumi
 
                 ' When the average exceeds 200, every score is scaled down. For example, an
                 ' average of 250 and a boat total of 300 give 120.0.
-                If fgoukei(7) > 200 Then
+                If fgoukei(7) > 400 Then
                     For imx = 1 To 6
-                        fgoukei(imx) = Math.Round(Val(fgoukei(imx)) / 2.5, 1)
+                        fgoukei(imx) = Math.Round(Val(fgoukei(imx)) / 3.5, 1)
                     Next
                 Else
                     If fgoukei(7) > 300 Then
@@ -642,9 +642,9 @@ Partial Public Class Bangumi
                             fgoukei(imx) = Math.Round(Val(fgoukei(imx)) / 3, 1)
                         Next
                     Else
-                        If fgoukei(7) > 400 Then
+                        If fgoukei(7) > 200 Then
                             For imx = 1 To 6
-                                fgoukei(imx) = Math.Round(Val(fgoukei(imx)) / 3.5, 1)
+                                fgoukei(imx) = Math.Round(Val(fgoukei(imx)) / 2.5, 1)
                             Next
                         End If
                     End If
