@@ -82,7 +82,7 @@ Partial Public Class Bangumi
         '****************ファイルのｄｌ****************
         bhidzuke = Mid(DateTimePicker2.Value, 3, 8)
         bhidzuke = bhidzuke & ".lzh"
-        bhidzuke2 = Mid(Label3.Text, 1, 7)
+        bhidzuke2 = Mid(DateTimePicker2.Value, 1, 7)
 
         bhidzuke = Replace(bhidzuke, "/", "")
         bhidzuke2 = Replace(bhidzuke2, "/", "")
@@ -183,7 +183,7 @@ Partial Public Class Bangumi
                         .sReceTitol = Trim(SbTitol.Text)
                         .sRace = Trim(Mid(Trim(Label42.Text), 3, 2)) & "R"
                         .sSinkotei = Trim(Label43.Text)
-                        .sDate = Mid(Label3.Text, 1, 10)
+                        .sDate = Mid(DateTimePicker2.Value, 1, 10)
                         .sTenki = Trim(dd(0))
                         .sKase = Trim(dd(1))
                         .sNami = Trim(dd(2))
