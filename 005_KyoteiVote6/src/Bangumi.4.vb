@@ -95,6 +95,7 @@ Partial Public Class Bangumi
 
         Dim strSaveName As String
         strSaveName = bdrive & "\Vote6\data\" & "k" & bhidzuke
+        Directory.CreateDirectory(bdrive & "\Vote6\data\")
 
         ProgressBar1.Value = 18 'プログレスバーの値をセット
 
@@ -172,7 +173,7 @@ Partial Public Class Bangumi
                     out = Val(Label42.Text)
                     If File.Exists(Fname3) = True Then
                         lNum = FileLen(Fname3) / Len(New BangmiClass2)
-                        If lNum > out Then
+                        If lNum >= out Then
                             FileGet(i, Bangmi, out)
                         End If
                     End If
@@ -180,9 +181,7 @@ Partial Public Class Bangumi
                         .sCode = Trim(Bcod.Text)
                         .sBaj = Trim(Kbas.Text)
                         .sTitol = Trim(Taitol.Text)
-                        .sReceTitol = Trim(SbTitol.Text)
                         .sRace = Trim(Mid(Trim(Label42.Text), 3, 2)) & "R"
-                        .sSinkotei = Trim(Label43.Text)
                         .sDate = Mid(DateTimePicker2.Value, 1, 10)
                         .sTenki = Trim(dd(0))
                         .sKase = Trim(dd(1))
