@@ -8,6 +8,8 @@ Partial Public Class GrTHyji
     ''' pictures from them.
     ''' </summary>
     Private Sub Label1_TextChanged(sender As Object, e As EventArgs) Handles Label1.TextChanged
+        ' Mono's PictureBox throws where .NET ignores an ImageLocation set while a load runs.
+        On Error Resume Next
 
         ' The per-race stake (THK), profit (THR) and payout (THM) start from zero. THvote1 and
         ' THvote2 are not set here, so the overall sums add onto whatever those labels already
