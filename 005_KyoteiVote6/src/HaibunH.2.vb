@@ -4,7 +4,7 @@ Partial Public Class HaibunH
     Dim Drv As String   ' ドライブ
 
 
-    Private Sub HaibunH_Load(sender As Object, e As EventArgs)
+    Private Sub HaibunH_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Left = MainTop.Left + (MainTop.Width - Me.Width) / 2
         Me.Top = MainTop.Top + (MainTop.Height - Me.Height) / 2
 
