@@ -33,10 +33,10 @@ Partial Public Class GrTHyji
         ozu.Show()
         ' Column 94's text is converted implicitly to Date and throws if it doesn't parse.
         ozu.DateTimePicker1.Value = ListView1.SelectedItems(0).SubItems(94).Text
+        ozu.Label70.Text = 1
         ozu.ComboBox1.Text = ListView1.SelectedItems(0).SubItems(2).Text
         ozu.ComboBox2.Text = ListView1.SelectedItems(0).SubItems(3).Text
         ozu.ComboBox3.Text = Replace(ListView1.SelectedItems(0).SubItems(6).Text, "人気", "")
-        ozu.Label70.Text = 1
     End Sub
 
     Private Sub ListView1_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles ListView1.ColumnClick
