@@ -111,10 +111,9 @@ Public Class SyusiH
         ' Only folders whose names start with "20" are listed as years.
         Dim dirs5 As String() = System.IO.Directory.GetDirectories(Drv + "\Vote6\", "20*")
         For Each dirs As String In dirs5
-            ListData(6) = dirs + System.Environment.NewLine
-            ' The appended line break is two characters, so the last six are the four-digit year
-            ' plus that break; later code reads only the first four characters.
-            ListData(6) = Microsoft.VisualBasic.Right(ListData(6), 6)
+            ListData(6) = dirs
+            ' The last four characters are the year, so the item matches the year set below.
+            ListData(6) = Microsoft.VisualBasic.Right(ListData(6), 4)
             ListData(6) = ListData(6) + "年"
 
             ComboBox2.Items.Add(ListData(6))
@@ -122,10 +121,10 @@ Public Class SyusiH
 
         Dim Files5 As String() = System.IO.Directory.GetFiles(Drv + "\Vote6\" + Microsoft.VisualBasic.Mid(Trim(WorkDate), 1, 4) + "\", "*.txt")
         For Each Files As String In Files5
-            ListData(6) = Files + System.Environment.NewLine
-            ' "03Income.txt" is twelve characters plus the two-character line break, so the last
-            ' fourteen start with the month and Left 2 gives "03".
-            ListData(6) = Microsoft.VisualBasic.Right(ListData(6), 14)
+            ListData(6) = Files
+            ' "03Income.txt" is twelve characters, so the last twelve start with the month and
+            ' Left 2 gives "03".
+            ListData(6) = Microsoft.VisualBasic.Right(ListData(6), 12)
             ListData(6) = Microsoft.VisualBasic.Left(ListData(6), 2)
             ListData(6) = ListData(6) + "月"
             ComboBox1.Items.Add(ListData(6))
@@ -150,8 +149,8 @@ Public Class SyusiH
         Dim Files5 As String() = System.IO.Directory.GetFiles(Drv + "\Vote6\" + Trim(DirectoryName) + "\", "*.txt")
 
         For Each Files As String In Files5
-            ListData(6) = Files + System.Environment.NewLine
-            ListData(6) = Microsoft.VisualBasic.Right(ListData(6), 14)
+            ListData(6) = Files
+            ListData(6) = Microsoft.VisualBasic.Right(ListData(6), 12)
             ListData(6) = Microsoft.VisualBasic.Left(ListData(6), 2)
             ListData(6) = ListData(6) + "月"
             ComboBox1.Items.Add(ListData(6))
