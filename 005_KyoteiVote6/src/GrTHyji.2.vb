@@ -64,8 +64,9 @@ Partial Public Class GrTHyji
             ' sides reads as 0 and also matches.
             If Val(LItem.SubItems(95).Text) = Val(Label1.Text) Then
                 ' A ListViewItem can belong to only one ListView at a time, so each record is
-                ' cloned. Adding the original item from MainTop.ListView4 would throw.
-                ListView1.Items.Add(LItem.Clone)
+                ' cloned. Adding the original item from MainTop.ListView4 would throw. Mono's Clone
+                ' leaves the copied subitems owned by the original, so a new item takes them over.
+                ListView1.Items.Add(New ListViewItem(CType(LItem.Clone, ListViewItem).SubItems.Cast(Of ListViewItem.ListViewSubItem).ToArray(), -1) With {.Checked = LItem.Checked})
 
                 ' Only records with a positive unit count count toward the overall totals. Column
                 ' 8 must also contain 成功 and must not contain 不的中投票. All three tests run because
