@@ -4,7 +4,7 @@ Imports KyoteiVote6.Module1
 ' GrTHyji, HaibunH, OzuHyg, SyusiH and Lastinfo, fed with records written in Module1's layouts.
 Public Class ViewsTests
     Private ReadOnly Top As MainTop = KyoteiVote6.My.MyProject.Forms.MainTop
-    Private ReadOnly Day As String = VoteDir() & "2026/12/"
+    Private ReadOnly Day As String = VoteDir() & "2031/07/"
 
     Private Shared Sub Put(path As String, size As Integer, ParamArray recs As ValueType())
         Directory.CreateDirectory(IO.Path.GetDirectoryName(path))
@@ -21,7 +21,7 @@ Public Class ViewsTests
     Private Function Bet(no As Integer, race As String, units As Integer, status As String, payout As Integer, Optional group As String = "3") As ListViewItem
         Dim d(120) As String
         d(0) = no : d(1) = If(payout > 0, "的中", "") : d(2) = "01 桐生" : d(3) = race : d(5) = "10:30" : d(6) = "3連単"
-        d(7) = units : d(8) = status : d(10) = payout : d(94) = "2026/12/15" : d(95) = group
+        d(7) = units : d(8) = status : d(10) = payout : d(94) = "2031/07/23" : d(95) = group
         Return New ListViewItem(d)
     End Function
 
@@ -45,18 +45,18 @@ Public Class ViewsTests
 
     <Fact>
     Sub GroupTotalsAndMenus()
-        Top.Label2.Text = "2026/12/15"
+        Top.Label2.Text = "2031/07/23"
         Top.ListView4.Items.Clear()
         Top.ListView4.Items.AddRange({Bet(1, "01R", 5, "投票成功", 1250), Bet(2, "01R", 2, "投票成功", 0), Bet(3, "05R", 3, "投票成功", 0),
                                       Bet(4, "05R", 4, "不的中投票成功", 0), Bet(5, "01R", 9, "投票成功", 900, "4")})
         Dim h As HaibunClass
         h.sBaj = "01 桐生" : h.sRace = "01R" : h.sGr = "3" : h.sKaime1 = "1-2-4" : h.sOzu1 = "12.5" : h.sMaisu1 = "4" : h.sFnken1 = "3連単"
         h.sKaime2 = "1-2-3" : h.sOzu2 = "8.5" : h.sMaisu2 = "6" : h.sFnken2 = "3連単" : h.sTotal = "10" : h.sOikin = "300"
-        Put(Day & "15DistriList.txt", Len(h), h)
-        Put(Day & "15OdssList.txt", Len(New OzuiClass), Odds())
+        Put(Day & "23DistriList.txt", Len(h), h)
+        Put(Day & "23OdssList.txt", Len(New OzuiClass), Odds())
         Dim b = Fixed(Of BangmiClass2)(), b2 = Fixed(Of BangmiClass2)()
         b.sBaj = "01 桐生" : b.sRace = "01R" : b2.sBaj = "01 桐生" : b2.sRace = "02R"
-        Put(Day & "15Bangmi3.txt", Len(b), b, b2)
+        Put(Day & "23Bangmi3.txt", Len(b), b, b2)
 
         Dim f As New GrTHyji
         f.Show()
@@ -85,6 +85,48 @@ Public Class ViewsTests
         Assert.Equal(Color.Red, oz.KaimeLabel2.BackColor)
         Assert.Equal({"01 桐生"}, oz.ComboBox1.Items.Cast(Of String))
         oz.Close()
+        Dim click = GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        click.Invoke(f.ListView1, {New ColumnClickEventArgs(3)})
+        Assert.Equal({"05R", "05R", "01R", "01R"}, f.ListView1.Items.Cast(Of ListViewItem).Select(Function(x) x.SubItems(3).Text))
         f.Close()
+    End Sub
+
+    Private Shared Function Income(day As String, stake As String, payout As String) As ValueType
+        Dim r As SyusiClass
+        r.sDate = day : r.sTHKing = stake : r.sHarai = payout : r.sRieki = payout - stake
+        Return r
+    End Function
+
+    <Fact>
+    Sub IncomeByMonth()
+        Top.Label2.Text = "2031/07/23"
+        Put(VoteDir() & "2031/07Income.txt", Len(New SyusiClass), Income("2031/07/01", "1000", "1500"), Income("2031/07/02", "2000", "0"))
+        Put(VoteDir() & "2030/06Income.txt", Len(New SyusiClass), Income("2030/06/30", "500", "800"))
+        Dim f As New SyusiH
+        f.Show()
+        Pump()
+        Assert.Equal({"2031年", "07月", "2"}, {f.ComboBox2.Text, f.ComboBox1.Text, f.ListView1.Items.Count & ""})
+        Assert.Contains("2030年", f.ComboBox2.Items.Cast(Of String))
+        Assert.Equal(f.ComboBox2.Items.IndexOf("2031年"), f.ComboBox2.SelectedIndex)
+        f.ComboBox2.SelectedItem = "2030年"
+        Assert.Equal({"06月"}, f.ComboBox1.Items.Cast(Of String))
+        f.ComboBox1.SelectedIndex = 0
+        Assert.Equal({"1", "2030/06/30", "500", "800", "300"}, f.ListView1.Items.Cast(Of ListViewItem).Single().SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(5).Select(Function(x) x.Text))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub PreRaceInfoKeepsSize()
+        Dim keep = Application.StartupPath & "/TopLeft2.txt"
+        File.WriteAllText(keep, "400, 500")
+        Top.txtResult.Text = "about:blank"
+        Dim f As New Lastinfo
+        f.Show()
+        Pump()
+        Assert.Equal(New Size(500, 400), f.Size)
+        f.Size = New Size(640, 480)
+        f.Close()
+        Assert.Equal("480, 640", File.ReadAllText(keep))
+        File.Delete(keep)
     End Sub
 End Class
