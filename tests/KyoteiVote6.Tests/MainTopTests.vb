@@ -1,4 +1,3 @@
-Imports KyoteiVote6
 
 Public Class MainTopTests
     Private Function OpenMainTop() As MainTop

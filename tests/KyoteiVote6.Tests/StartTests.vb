@@ -1,4 +1,3 @@
-Imports KyoteiVote6
 
 Public Class StartTests
     Const Settings As String = "Software\VB and VBA Program Settings\MicroSoftB"

@@ -29,7 +29,8 @@ Public Module Ui
             If Not f.GetType().Name.Contains("MessageBox") Then Continue For
             Dim buttons = f.Controls.OfType(Of Button)().ToList()
             Seen.Add(String.Join(" ", f.Controls.OfType(Of Control).Where(Function(c) Not TypeOf c Is Button).Select(Function(c) c.Text)) & f.Text)
-            Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = answerWith), buttons.FirstOrDefault())
+            ' Mono's boxes don't give every button its DialogResult: its text names it too.
+            Dim b = If(buttons.FirstOrDefault(Function(x) x.DialogResult = answerWith OrElse x.Text.Replace("&", "") = answerWith.ToString()), buttons.FirstOrDefault())
             If b IsNot Nothing Then b.PerformClick() Else f.Close()
         Next
     End Sub
