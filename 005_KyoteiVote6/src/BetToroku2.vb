@@ -27,7 +27,7 @@ Partial Public Class BetToroku2
     ''' Saves the CheckBox3 option to the ini file and the grid's first three columns to record 1 of
     ''' Inpot.txt. The buffers hold at most 301 rows, indexes 0 to 300.
     ''' </summary>
-    Private Sub BetToroku2_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub BetToroku2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Dim cKAISUU2(300) As String
         Dim cPlayerName2(300) As String
         Dim cHitWeight2(300) As String
@@ -71,7 +71,7 @@ Partial Public Class BetToroku2
     ''' Centres the form over MainTop, loads the CheckBox3 option, and copies the 24 loss amounts
     ''' from the main window.
     ''' </summary>
-    Private Sub BetToroku2_Load(sender As Object, e As EventArgs)
+    Private Sub BetToroku2_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' If a step fails, for example CBool on ini text that is not a Boolean, that step is
         ' skipped and loading continues.
         On Error Resume Next
@@ -210,5 +210,23 @@ Partial Public Class BetToroku2
         ' Clearing Checked here raises CheckedChanged once more. That second pass only repeats the
         ' same move.
         RadioButton1.Checked = False
+    End Sub
+    Private Sub 削除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 削除ToolStripMenuItem.Click
+        If MessageBox.Show("削除しますか?", "データ確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            DataGridView2.Rows.RemoveAt(DataGridView2.CurrentCell.RowIndex)
+        End If
+    End Sub
+    Private Sub すべて削除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles すべて削除ToolStripMenuItem.Click
+        If MessageBox.Show("すべて削除しますか?", "データ確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            DataGridView2.Rows.Clear()
+        End If
+    End Sub
+    Private Sub RadioButton9_Click(sender As Object, e As EventArgs) Handles RadioButton9.Click
+        Dim path As String = Drv + "\Vote6\Sample.csv"
+        If RadioButton9.Checked = True AndAlso MessageBox.Show("サンプルファイルを作成しますか?", "データ確認", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+            System.IO.File.WriteAllText(path, "桐生,1R,3連単,Gr01,123,1-3-2" & vbCrLf & "住之江,12R,2連複,Gr02,12,1-3" & vbCrLf, Encoding.GetEncoding("shift_jis"))
+            MessageBox.Show(path & " に作成しました。", "確認", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+        RadioButton9.Checked = False
     End Sub
 End Class
