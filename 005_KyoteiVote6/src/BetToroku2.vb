@@ -40,7 +40,7 @@ Partial Public Class BetToroku2
             ReDim .TextBox(300)
             .Yobi = New String(300) {}
         End With
-        WritePrivateProfileString("BetToroku2", "CheckBox1", CheckBox3.Checked.ToString, iniFileName)
+        WritePrivateProfileString("BetToroku2", "CheckBox3", CheckBox3.Checked.ToString, iniFileName)
         For I = 0 To DataGridView1.RowCount - 1
             cKAISUU2(I) = DataGridView1.Rows(I).Cells(0).Value
             cPlayerName2(I) = DataGridView1.Rows(I).Cells(1).Value

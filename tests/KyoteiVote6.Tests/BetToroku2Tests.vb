@@ -13,25 +13,24 @@ Public Class BetToroku2Tests
         CType(dlg.AcceptButton, Button).PerformClick()
     End Sub
 
-    ' Opens BetToroku2 as MainTop's menu does, over a race list holding 桐生 1R (10:30) and 住之江 12R (16:40).
+    ' Opens BetToroku2 from MainTop's menu, over a race list holding 桐生 1R (10:30) and 住之江 12R (16:40).
     Private Shared Function Open(Optional fresh As Boolean = True) As BetToroku2
         Directory.CreateDirectory(VoteDir())
-        If fresh Then File.Delete(VoteDir() & "Inpot.txt") : File.Delete(VoteDir() & "KyoteiVote6.ini")
+        If fresh Then File.Delete(VoteDir() & "Inpot.txt")
         Dim m = KyoteiVote6.My.MyProject.Forms.MainTop
         m.Label2.Text = "2026/12/15"
         m.ListView1.Items.Clear() : m.ListView4.Items.Clear() : m.ListView6.Items.Clear() : m.ComboBox5.Items.Clear()
         m.ListView1.Items.Add(New ListViewItem({"1", "0101", "", "", "", "10:30"}))
         m.ListView1.Items.Add(New ListViewItem({"2", "1212", "", "", "", "16:40"}))
         For g = 1 To 24 : m.ComboBox5.Items.Add(g.ToString("00")) : Next
-        Dim f As New BetToroku2
-        f.Show()
+        m.BetToroku2Menu.PerformClick()
         Pump()
-        Return f
+        Return Application.OpenForms.OfType(Of BetToroku2).Last()
     End Function
 
     Private Shared Sub Import(f As BetToroku2, path As String)
         pickPath = path
-        If picker Is Nothing Then picker = New Timer With {.Interval = 100}
+        picker = New Timer With {.Interval = 100}
         picker.Start()
         f.Button1.PerformClick()
         Pump()
@@ -112,11 +111,12 @@ Public Class BetToroku2Tests
     Sub SettingsKeptAcrossCloseAndReopen()
         Dim f = Open()
         Import(f, Csv())
-        f.CheckBox3.Checked = True
+        Dim was = f.CheckBox3.Checked
+        f.CheckBox3.Checked = Not was
         f.DataGridView1.Rows(1).Cells(1).Value = "3000"
         f.Close()
         f = Open(False)
-        Assert.True(f.CheckBox3.Checked)
+        Assert.Equal(Not was, f.CheckBox3.Checked)
         Import(f, Csv())
         Assert.Equal("3000", CStr(f.DataGridView1.Rows(1).Cells(1).Value))
         f.Close()
