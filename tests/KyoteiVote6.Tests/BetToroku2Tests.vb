@@ -124,6 +124,7 @@ Public Class BetToroku2Tests
 
     <Fact>
     Sub SampleFileImportsBack()
+        File.Delete(VoteDir() & "Sample.csv")
         Dim f = Open()
         Answer(DialogResult.Yes)
         f.RadioButton9.PerformClick()
