@@ -1,5 +1,3 @@
-Imports KyoteiVote6
-Imports KyoteiVote6.Module1
 
 ' GrTHyji, HaibunH, OzuHyg, SyusiH and Lastinfo, fed with records written in Module1's layouts.
 Public Class ViewsTests
@@ -58,10 +56,11 @@ Public Class ViewsTests
         b.sBaj = "01 桐生" : b.sRace = "01R" : b2.sBaj = "01 桐生" : b2.sRace = "02R"
         Put(Day & "23Bangmi3.txt", Len(b), b, b2)
 
-        Dim f As New GrTHyji
-        f.Show()
-        f.Label1.Text = "3"
+        If Not Top.ComboBox5.Items.Contains("03") Then Top.ComboBox5.Items.Add("03")
+        Top.ComboBox5.SelectedItem = "03"
+        Top.GrTHyjiMenu.PerformClick()
         Pump()
+        Dim f = Application.OpenForms.OfType(Of GrTHyji)().Single()
         Assert.Equal(4, f.ListView1.Items.Count)
         Assert.Equal({"1000", "1250", "250"}, {f.THvote1.Text, f.THvote2.Text, f.THvote3.Text})
         Assert.Equal({"700", "1250", "550"}, {f.THK1_1.Text, f.THM1_1.Text, f.THR1_1.Text})
@@ -102,9 +101,9 @@ Public Class ViewsTests
         Top.Label2.Text = "2031/07/23"
         Put(VoteDir() & "2031/07Income.txt", Len(New SyusiClass), Income("2031/07/01", "1000", "1500"), Income("2031/07/02", "2000", "0"))
         Put(VoteDir() & "2030/06Income.txt", Len(New SyusiClass), Income("2030/06/30", "500", "800"))
-        Dim f As New SyusiH
-        f.Show()
+        Top.SyusiHMenu.PerformClick()
         Pump()
+        Dim f = Application.OpenForms.OfType(Of SyusiH)().Single()
         Assert.Equal({"2031年", "07月", "2"}, {f.ComboBox2.Text, f.ComboBox1.Text, f.ListView1.Items.Count & ""})
         Assert.Contains("2030年", f.ComboBox2.Items.Cast(Of String))
         Assert.Equal(f.ComboBox2.Items.IndexOf("2031年"), f.ComboBox2.SelectedIndex)
@@ -120,9 +119,9 @@ Public Class ViewsTests
         Dim keep = Application.StartupPath & "/TopLeft2.txt"
         File.WriteAllText(keep, "400, 500")
         Top.txtResult.Text = "about:blank"
-        Dim f As New Lastinfo
-        f.Show()
+        Top.LastinfoMenu.PerformClick()
         Pump()
+        Dim f = Application.OpenForms.OfType(Of Lastinfo)().Single()
         Assert.Equal(New Size(500, 400), f.Size)
         f.Size = New Size(640, 480)
         f.Close()
