@@ -75,7 +75,7 @@ Partial Public Class BetToroku3
         End If
     End Sub
 
-    Private Sub BetToroku3_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BetToroku3_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Dim rtValue As String, hCafe As Int16, MFile As String, Buf(6) As String
         Dim bidBufer As BangmiClass, Vmai As Integer, iii As Integer, Fln As Integer
         Dim Chek4 As ChecKClass4, cBufer As BanOdssClass
@@ -364,7 +364,7 @@ Partial Public Class BetToroku3
         End If
     End Sub
 
-    Private Sub BetToroku3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub BetToroku3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The values are stored as "True" or "False", the form that Load converts back with CType.
         WritePrivateProfileString("BetToroku3", "CheckBox1", CheckBox1.Checked.ToString, iniFileName)
         WritePrivateProfileString("BetToroku3", "CheckBox2", CheckBox2.Checked.ToString, iniFileName)
