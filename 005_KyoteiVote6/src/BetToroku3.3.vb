@@ -461,9 +461,9 @@ LP6:
                                     bet(ndx) = Val(Microsoft.VisualBasic.Left(Trim(bet(ndx)), 1)) & "-" & Val(Mid(Trim(bet(ndx)), 2, 1)) & "-" _
                                         & Val(Microsoft.VisualBasic.Right(Trim(bet(ndx)), 1))
                                 End If
-                                ndx = ndx + 2
-                                If ndx >= 91 Then Exit For
                             End If
+                            ndx = ndx + 2
+                            If ndx >= 91 Then Exit For
                         Next
                     End If
 

@@ -236,11 +236,10 @@ Partial Public Class BetToroku3
 
             FileOpen(hCafe, MFile, OpenMode.Random, , , Len(bidBufer))
 
-            ' The loop runs once, with Fln = Vmai. Only the last record is read, using 1-based
-            ' Random-mode record numbers.
-            For Fln = Vmai To Vmai Step 1
+            ' Every record is read, using 1-based Random-mode record numbers.
+            For Fln = 1 To Vmai Step 1
                 FileGet(hCafe, bidBufer, Fln)
-                ' A last record whose date differs from the first 10 characters of Label2 ends
+                ' A record whose date differs from the first 10 characters of Label2 ends
                 ' Load at once. The grid loading below is then skipped too, and both grids stay as
                 ' the designer left them.
                 If Trim(bidBufer.sDate) <> Mid(Trim(MainTop.Label2.Text), 1, 10) Then
