@@ -314,8 +314,8 @@ LP5:
                                                 Next
                                                 bet(pos) = boats(1) & boats(2) & boats(3)
                                             End If
-LP6:
                                             pos = pos + 2
+LP6:
                                         End If
                                     Next
                                 Next

@@ -41,6 +41,7 @@ Partial Class BetToroku3
         DataGridView3.ContextMenuStrip.Items.Add(ToolStripMenuItem2)
         For Each g In {DataGridView1, DataGridView3}
             g.RowHeadersVisible = False
+            g.AllowUserToAddRows = False
             g.Columns.Add("R", "R")
             g.Columns.Add("Kin", "金額")
             g.Columns(0).Width = 35
