@@ -355,8 +355,9 @@ Partial Public Class BetToroku3
 
         If e.KeyChar = Chr(13) Then
 
-            If FocusRow >= 2 Then FocusRow = DataGridView2.CurrentCell.RowIndex - 2
+            FocusRow = DataGridView2.CurrentCell.RowIndex
             If FocusRow = 1 Then FocusRow = 0
+            If FocusRow >= 2 Then FocusRow = DataGridView2.CurrentCell.RowIndex - 2
 
             FocusCol = DataGridView2.CurrentCell.ColumnIndex
 
