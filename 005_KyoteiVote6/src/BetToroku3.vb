@@ -263,11 +263,11 @@ Partial Public Class BetToroku3
             '入力するファイル名
             FileOpen(hCafe, MFile, OpenMode.Random, , , Len(Chek4))
             FileGet(hCafe, Chek4, 1)
-            ' TextBox(250) is the last row index to read. A value of "11" reads indexes 0 to 11,
+            ' TextBox(250) is the row count Saves1 wrote. A value of "12" reads indexes 0 to 11,
             ' which is at most 12 rows.
             Fln = Val(Chek4.TextBox(250))
 
-            For iii = 0 To Fln
+            For iii = 0 To Fln - 1
                 ' A row is added only when both values are positive. The first entry with a zero
                 ' or non-numeric value ends the list.
                 If Val(Chek4.Checked(iii)) > 0 And Val(Chek4.TextBox(iii)) > 0 Then
@@ -286,7 +286,7 @@ Partial Public Class BetToroku3
             FileGet(hCafe, Chek4, 2)
             Fln = Val(Chek4.TextBox(250))
 
-            For iii = 0 To Fln
+            For iii = 0 To Fln - 1
                 If Val(Chek4.Checked(iii)) > 0 And Val(Chek4.TextBox(iii)) > 0 Then
                     Me.DataGridView3.Rows.Add(Trim(Chek4.Checked(iii)), Trim(Chek4.TextBox(iii)))
                 Else
