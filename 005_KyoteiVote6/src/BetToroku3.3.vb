@@ -314,8 +314,8 @@ LP5:
                                                 Next
                                                 bet(pos) = boats(1) & boats(2) & boats(3)
                                             End If
-LP6:
                                             pos = pos + 2
+LP6:
                                         End If
                                     Next
                                 Next
@@ -461,9 +461,9 @@ LP6:
                                     bet(ndx) = Val(Microsoft.VisualBasic.Left(Trim(bet(ndx)), 1)) & "-" & Val(Mid(Trim(bet(ndx)), 2, 1)) & "-" _
                                         & Val(Microsoft.VisualBasic.Right(Trim(bet(ndx)), 1))
                                 End If
-                                ndx = ndx + 2
-                                If ndx >= 91 Then Exit For
                             End If
+                            ndx = ndx + 2
+                            If ndx >= 91 Then Exit For
                         Next
                     End If
 

@@ -75,7 +75,7 @@ Partial Public Class BetToroku3
         End If
     End Sub
 
-    Private Sub BetToroku3_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BetToroku3_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Dim rtValue As String, hCafe As Int16, MFile As String, Buf(6) As String
         Dim bidBufer As BangmiClass, Vmai As Integer, iii As Integer, Fln As Integer
         Dim Chek4 As ChecKClass4, cBufer As BanOdssClass
@@ -236,11 +236,10 @@ Partial Public Class BetToroku3
 
             FileOpen(hCafe, MFile, OpenMode.Random, , , Len(bidBufer))
 
-            ' The loop runs once, with Fln = Vmai. Only the last record is read, using 1-based
-            ' Random-mode record numbers.
-            For Fln = Vmai To Vmai Step 1
+            ' Every record is read, using 1-based Random-mode record numbers.
+            For Fln = 1 To Vmai Step 1
                 FileGet(hCafe, bidBufer, Fln)
-                ' A last record whose date differs from the first 10 characters of Label2 ends
+                ' A record whose date differs from the first 10 characters of Label2 ends
                 ' Load at once. The grid loading below is then skipped too, and both grids stay as
                 ' the designer left them.
                 If Trim(bidBufer.sDate) <> Mid(Trim(MainTop.Label2.Text), 1, 10) Then
@@ -264,11 +263,11 @@ Partial Public Class BetToroku3
             '入力するファイル名
             FileOpen(hCafe, MFile, OpenMode.Random, , , Len(Chek4))
             FileGet(hCafe, Chek4, 1)
-            ' TextBox(250) is the last row index to read. A value of "11" reads indexes 0 to 11,
+            ' TextBox(250) is the row count Saves1 wrote. A value of "12" reads indexes 0 to 11,
             ' which is at most 12 rows.
             Fln = Val(Chek4.TextBox(250))
 
-            For iii = 0 To Fln
+            For iii = 0 To Fln - 1
                 ' A row is added only when both values are positive. The first entry with a zero
                 ' or non-numeric value ends the list.
                 If Val(Chek4.Checked(iii)) > 0 And Val(Chek4.TextBox(iii)) > 0 Then
@@ -287,7 +286,7 @@ Partial Public Class BetToroku3
             FileGet(hCafe, Chek4, 2)
             Fln = Val(Chek4.TextBox(250))
 
-            For iii = 0 To Fln
+            For iii = 0 To Fln - 1
                 If Val(Chek4.Checked(iii)) > 0 And Val(Chek4.TextBox(iii)) > 0 Then
                     Me.DataGridView3.Rows.Add(Trim(Chek4.Checked(iii)), Trim(Chek4.TextBox(iii)))
                 Else
@@ -364,7 +363,7 @@ Partial Public Class BetToroku3
         End If
     End Sub
 
-    Private Sub BetToroku3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub BetToroku3_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The values are stored as "True" or "False", the form that Load converts back with CType.
         WritePrivateProfileString("BetToroku3", "CheckBox1", CheckBox1.Checked.ToString, iniFileName)
         WritePrivateProfileString("BetToroku3", "CheckBox2", CheckBox2.Checked.ToString, iniFileName)
