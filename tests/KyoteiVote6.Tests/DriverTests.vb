@@ -1,11 +1,7 @@
-Imports KyoteiVote6
-Imports Microsoft.Win32
-
 ' The browser check and driver downloads (Form5, FirefoxForm, EGForm, WebDR, Win7DR), opened as MainTop opens them.
 Public Class DriverTests
     ReadOnly top As MainTop = KyoteiVote6.My.MyProject.Forms.MainTop
     ReadOnly bits As String = If(Environment.Is64BitOperatingSystem, "64", "32")
-    Const Browsers As String = "SOFTWARE\Clients\StartMenuInternet\"
 
     Sub New()
         top.ComboBox62.SelectedIndex = -1
@@ -37,8 +33,10 @@ Public Class DriverTests
     End Function
 
     Private Function Browser(hasChrome As Boolean) As Form5
-        Registry.LocalMachine.CreateSubKey(Browsers & "Microsoft Edge").Close()
-        If hasChrome Then Registry.LocalMachine.CreateSubKey(Browsers & "Google Chrome").Close() Else Registry.LocalMachine.DeleteSubKeyTree(Browsers & "Google Chrome", False)
+        Using key = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Clients\StartMenuInternet")
+            key.CreateSubKey("Microsoft Edge").Close()
+            If hasChrome Then key.CreateSubKey("Google Chrome").Close() Else key.DeleteSubKeyTree("Google Chrome", False)
+        End Using
         Dim f As New Form5
         f.Show()
         f.Label3.Text = 2
@@ -73,7 +71,7 @@ Public Class DriverTests
     End Sub
 
     Private Function Edge(installed As String) As EGForm
-        Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Microsoft\Edge\BLBeacon", "Version", "120.0.2210.91")
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Microsoft\Edge\BLBeacon", "Version", "120.0.2210.91")
         Ui.Serve("developer.microsoft.com", "ja-jp/microsoft-edge/tools/webdriver/index.html", Text.Encoding.ASCII.GetBytes("<td>Version: 120.0.2210.91: x64</td>"))
         top.TextBox99.Text = installed
         top.EGFormMenu.PerformClick()
