@@ -1,11 +1,9 @@
-Imports KyoteiVote6VerUp2
-
 ' The updater (003 Form1): download KyoteiVote6UP.lzh, extract it into <drive>\Vote6\, install KyoteiVote6.exe beside it.
 Public Class UpdaterTests
     ReadOnly installed As String = Path.Combine(Application.StartupPath, "KyoteiVote6.exe")
     ReadOnly archive As String = Ui.VoteDir() & "Temp/KyoteiVote6UP.lzh"
 
-    Private Function Start() As Form1
+    Private Function Start() As KyoteiVote6VerUp2.Form1
         Ui.Answer(DialogResult.OK)
         Dim f = KyoteiVote6VerUp2.My.MyProject.Forms.Form1
         f.Show()
