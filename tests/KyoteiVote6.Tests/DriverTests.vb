@@ -45,7 +45,9 @@ Public Class DriverTests
 
     <Fact>
     Sub ChromeInstalledClosesTheCheck()
-        Assert.True(Browser(True).IsDisposed)
+        Dim f = Browser(True)
+        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Clients\StartMenuInternet\Google Chrome")
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
