@@ -6,6 +6,10 @@ Public Class DriverTests
     Sub New()
         top.ComboBox62.SelectedIndex = -1
         Ui.Answer(DialogResult.OK)
+        ' Each download test finds its driver only if this run put it there.
+        For Each name In {"geckodriver.exe", "msedgedriver.exe", "WebDriver.dll"}
+            File.Delete(Path.Combine(Application.StartupPath, name))
+        Next
     End Sub
 
     ' Pumps messages until done() holds (at most 20 s).
