@@ -1,6 +1,8 @@
 
 Public Class MainTopTests
     Private Function OpenMainTop() As MainTop
+        ' A new MainTop, as the start makes it: other tests may have left the default instance in use.
+        KyoteiVote6.My.MyProject.Forms.MainTop = Nothing
         Dim top = KyoteiVote6.My.MyProject.Forms.MainTop
         top.Show()
         Ui.Pump()
