@@ -221,7 +221,7 @@ Public Class Form1
         MessageBoxIcon.Information,
         MessageBoxDefaultButton.Button2)
         If ret = DialogResult.Yes Then
-            Process.Start(Application.StartupPath & "\KyoteiVote6.exe")
+            Process.Start(System.IO.Path.Combine(Application.StartupPath, "KyoteiVote6.exe"))
             End
         Else
             End
