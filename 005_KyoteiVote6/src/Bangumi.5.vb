@@ -332,9 +332,8 @@ Partial Public Class Bangumi
         MainTop.ComboBox14.Items.Clear()
 
         For Each aFileName As String In System.IO.Directory.GetFiles(Drv & "\Vote6\fan\")
-            ' This strips the folder and the "Book.txt" suffix so only the period name is listed.
-            ' Any other file left in the folder is listed under its full name.
-            StartName = Replace(aFileName, Drv & "\Vote6\fan\", "")
+            ' The file's own name without the "Book.txt" suffix, so only the period name is listed.
+            StartName = Path.GetFileName(aFileName)
             StartName = Replace(StartName, "Book.txt", "")
 
             MainTop.ComboBox14.Items.Add(Trim(StartName))

@@ -170,8 +170,7 @@ Public Class BangumiTests
         f.Close()
         Dim b = Rec(Of KyoteiVote6.FanB)("fan/fan2404Book.txt", 4320)
         Assert.Equal({"4320", "峰　竜太", "ﾐﾈ ﾘｭｳﾀ", "佐賀", "A1", "9012", "345", "90"}, {b.Number, b.Namekg, b.Namekn, b.Hometown, b.sClass, b.Shoritu, b.Course(1), b.NoCourseK1}.Select(AddressOf Trim))
-        ' Under Mono the listed name keeps a "/" (GetFiles joins the code's backslash folder with "/").
-        Assert.Equal({"fan2404"}, Top.ComboBox14.Items.Cast(Of String).Select(AddressOf Path.GetFileName))
+        Assert.Equal({"fan2404"}, Top.ComboBox14.Items.Cast(Of String))
         Assert.False(File.Exists(VoteDir() & "fan/fan2404.lzh"))
     End Sub
 End Class
