@@ -134,7 +134,7 @@ Partial Class MainTop
         Me.Lost24.Text = "0"
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.MenuStrip1, Me.KigenLabel, Me.KIgenDate, Me.Label2, Me.Label18, Me.Label62, Me.Label63, Me.ListView1, Me.ListView4, Me.ListView6, Me.ComboBox5, Me.ComboBox14, Me.ComboBox62, Me.TextBox99, Me.TextBox104, Me.TextBox105, Me.txtResult, Me.Lost1, Me.Lost2, Me.Lost3, Me.Lost4, Me.Lost5, Me.Lost6, Me.Lost7, Me.Lost8, Me.Lost9, Me.Lost10, Me.Lost11, Me.Lost12, Me.Lost13, Me.Lost14, Me.Lost15, Me.Lost16, Me.Lost17, Me.Lost18, Me.Lost19, Me.Lost20, Me.Lost21, Me.Lost22, Me.Lost23, Me.Lost24})
         Me.MainMenuStrip = Me.MenuStrip1
-        Me.ClientSize = New System.Drawing.Size(920, 620)
+        Me.ClientSize = New System.Drawing.Size(920, 891)
         Me.Name = "MainTop"
         Me.Text = "KyoteiVote6"
         Me.ResumeLayout(False)
