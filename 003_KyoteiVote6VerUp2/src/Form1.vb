@@ -97,6 +97,10 @@ Public Class Form1
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
+        If downloadClient IsNot Nothing AndAlso downloadClient.IsBusy Then
+            Exit Sub
+        End If
+
         Dim strdrive As String
 
         strdrive = Strings.Left(Application.StartupPath, 2)
@@ -107,10 +111,6 @@ Public Class Form1
         Label7.Visible = True
 
         Dim uri As System.Uri
-
-        If System.IO.File.Exists(Application.StartupPath & "\KyoteiVote6.exe") = True Then
-            System.IO.File.Delete(Application.StartupPath & "\KyoteiVote6.exe")
-        End If
 
         If System.IO.Directory.Exists(strdrive & "\Vote6\Temp\") = True Then
         Else
@@ -143,8 +143,10 @@ Public Class Form1
     End Sub
     Private Sub downloadClient_DownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
 
-        ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
-        ProgressBar1.Value = CInt(e.BytesReceived)
+        If e.TotalBytesToReceive > 0 Then
+            ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
+            ProgressBar1.Value = CInt(e.BytesReceived)
+        End If
         Label4.Text = e.TotalBytesToReceive & " byte 中 " & e.BytesReceived & " byte 完了 "
         Label7.Text = e.ProgressPercentage & " % 完了"
 
@@ -167,17 +169,11 @@ Public Class Form1
         End If
 
         If e.Error IsNot Nothing Then
-
+            MessageBox.Show(e.Error.Message, "警告", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
         MessageBox.Show("ダウンロードが完了しました。", "警告", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-
-        ProgressBar1.Visible = False
-        Button5.Visible = False
-        Button6.Visible = False
-        Button7.Visible = False
-        GroupBox1.Location = New System.Drawing.Point(12, 2)
 
         Threading.Thread.Sleep(1000)
 
@@ -187,12 +183,30 @@ Public Class Form1
         CMD = "e -n -jc " & strdrive & "\Vote6\Temp\KyoteiVote6UP.lzh " & strdrive & "\Vote6\"
         '解凍実行
 
-        Unlha(Handle, CMD, buff, 256)
+        Dim ret As Integer
+        Try
+            ret = Unlha(Handle, CMD, buff, 256)
+        Catch ex As Exception
+            ret = -1
+        End Try
+        If ret <> 0 Then
+            MessageBox.Show("解凍に失敗しました。", "警告", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+        ' The completion panel shows only once the archive is extracted.
+        ProgressBar1.Visible = False
+        Button5.Visible = False
+        Button6.Visible = False
+        Button7.Visible = False
+        GroupBox1.Location = New System.Drawing.Point(12, 2)
         If System.IO.File.Exists(strdrive & "\Vote6\Temp\KyoteiVote6UP.lzh") = True Then
             System.IO.File.Delete(strdrive & "\Vote6\Temp\KyoteiVote6UP.lzh")
         End If
         Button6.Enabled = False
         If System.IO.File.Exists(strdrive & "\Vote6\KyoteiVote6.exe") = True Then
+            If System.IO.File.Exists(Application.StartupPath & "\KyoteiVote6.exe") = True Then
+                System.IO.File.Delete(Application.StartupPath & "\KyoteiVote6.exe")
+            End If
             System.IO.File.Move(strdrive & "\Vote6\KyoteiVote6.exe", Application.StartupPath & "\KyoteiVote6.exe")
             System.IO.File.Delete(strdrive & "\Vote6\KyoteiVote6.exe")
         Else
