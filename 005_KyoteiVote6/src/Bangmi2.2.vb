@@ -236,6 +236,7 @@ Partial Public Class Bangmi2
                     ' 1. The six finish rows are then expected on the fourth to ninth lines of the
                     ' block.
                     ANo = 0
+                    Array.Clear(a, 3, 6)
                     ' These checks must stay in ascending order. "１１Ｒ" also contains "１Ｒ" and
                     ' "１２Ｒ" contains "２Ｒ", so the later two-digit test overwrites the earlier
                     ' match. Resetting BangR(2) drops any flush request that is still pending.
@@ -317,7 +318,7 @@ Partial Public Class Bangmi2
 
                 ' A finish row is taken only if its first three characters read as the expected
                 ' rank: 1 on the fourth line, 2 on the fifth, and so on. A row that fails leaves
-                ' the previous race's text in a(3..8). Each accepted row clears one slot of
+                ' its slot of a(3..8) empty, as the header clears them. Each accepted row clears one slot of
                 ' a(37..42), and the rank-1 row points Bstr at a(37).
                 If ValKOS = 10 And ANo = 4 And Val(VB.Left(Trim(K2text), 3)) = 1 Then
 
