@@ -104,7 +104,8 @@ Partial Public Class Bangmi2
 
 
         While True
-            Dim c As Integer = st.ReadByte()
+            Dim c As Integer = -1
+            c = st.ReadByte()
             If c = -1 Then Exit While
             wf.WriteByte(Convert.ToByte(c))
         End While
@@ -154,7 +155,8 @@ Partial Public Class Bangmi2
         Dim ws As New System.IO.FileStream(Nofilepath, System.IO.FileMode.Create, System.IO.FileAccess.Write)
 
         While True
-            Dim c As Integer = ss.ReadByte()
+            Dim c As Integer = -1
+            c = ss.ReadByte()
 
             If c = -1 Then Exit While
             ws.WriteByte(Convert.ToByte(c))
@@ -291,6 +293,7 @@ Partial Public Class Bangmi2
                     ' change in the number of lines between the header and the entrant table moves
                     ' every boat out of its slot.
                     Rcnt = 0
+                    ListView6.Items.Clear()
 
                     SbTitol.Text = Trim(Mid(ReadString, 1, 15))
 
@@ -766,9 +769,8 @@ Partial Public Class Bangmi2
 
                         ' stmp follows the order of rows in ListView6, not the boat digit. Rows
                         ' are added in boat order, so stmp equals the boat number only when all
-                        ' six rows of this race were accepted. ListView6 is cleared only after a
-                        ' boat-6 row, so rows from a race that never reached boat 6 stay ahead of
-                        ' the next race's rows.
+                        ' six rows of this race were accepted. ListView6 is cleared at each race
+                        ' header and after a boat-6 row, so only this race's rows are read here.
                         For Each li As System.Windows.Forms.ListViewItem In ListView6.Items
 
                             Ban.sSirusi(stmp) = Trim(li.SubItems.Item(0).Text)
@@ -826,10 +828,9 @@ Partial Public Class Bangmi2
                         End If
 
                         ListView1.Items.Add(sOi)
+                        Iti = ListView1.Items.Count - 1
 
-                        ' Iti starts at 0 on each click and counts only the races added here. It
-                        ' points at the item just added only if ListView1 was empty when the
-                        ' handler began.
+                        ' Iti points at the item just added.
                         ListView1.Items(Iti).SubItems.Add(Trim(Bcod.Text) & Trim(Mid(Trim(Label42.Text), 3, 2)))
                         ListView1.Items(Iti).SubItems.Add(Trim(Kbas.Text))
                         ListView1.Items(Iti).SubItems.Add(Trim(SbTitol.Text))
