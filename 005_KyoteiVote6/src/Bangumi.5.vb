@@ -14,9 +14,9 @@ Partial Public Class Bangumi
         Dim Fan As FanB
         Dim Drv As String
         Dim Stadium As String
-        ' Every error from here on is skipped and the next statement runs, so a failed download,
-        ' extraction or file open does not stop the later steps.
-        On Error Resume Next
+        ' Any error from here on jumps to ErrHandler, so a failed download, extraction or file
+        ' open stops the later steps.
+        On Error GoTo ErrHandler
         ' Each array gets indexes 0 to 6. Only 1 to 6 are filled, one per course, and index 0
         ' stays empty.
         ReDim Fan.Course(6)
@@ -93,8 +93,8 @@ Partial Public Class Bangumi
         lzhup = "e -n -jc " & Drv & "\Vote6\fan\" & Trim(ComboBox1.Text) & " " & Drv & "\Vote6\fan\"
         Call Unlha(Me.Handle, lzhup, Console32, 256)
 
-        ' The URL and download path use the trimmed combo text, but this name is not trimmed.
-        Dim aYomi As String = Replace(ComboBox1.Text, ".lzh", "")
+        ' The URL, the download path and this name all use the trimmed combo text.
+        Dim aYomi As String = Replace(Trim(ComboBox1.Text), ".lzh", "")
 
         'テキストファイルの存在チェック
         If File.Exists(Drv & "\Vote6\fan\" & aYomi & ".txt") = True Then
@@ -344,6 +344,10 @@ Partial Public Class Bangumi
             Else
             End If
         Next
+        Exit Sub
+ErrHandler:
+        ProgressBar1.Visible = False
+        MsgBox(Err.Description)
     End Sub
 
 End Class
