@@ -118,9 +118,11 @@ Partial Public Class BetToroku2
                 ' Two rows with different column 1 values and the same start time clash. Row K is
                 ' moved one minute earlier; for example, 10:30 becomes 10:29.
                 If LTrim(RTrim(DataGridView2.Rows(J).Cells(1).Value)) <> LTrim(RTrim(DataGridView2.Rows(K).Cells(1).Value)) And LTrim(RTrim(DataGridView2.Rows(J).Cells(5).Value)) = LTrim(RTrim(DataGridView2.Rows(K).Cells(5).Value)) Then
+                    If Not IsDate(Trim(DataGridView2.Rows(K).Cells(5).Value)) Then Continue For
                     DTime = Trim(DataGridView2.Rows(K).Cells(5).Value)
                     DTime = DTime.AddMinutes(-1)
                     All_Check(0) = VB.Format(DTime, "HH:mm")
+                    Flg = 0
 LOOP_1:
                     ' If the new time is already used by a row with a different column 1 value,
                     ' that row's time is taken and moved back by 2, 3 or 4 minutes depending on
@@ -141,8 +143,8 @@ LOOP_1:
                                 End If
                                 All_Check(0) = VB.Format(DTime, "HH:mm")
                                 Flg = Flg + 1
-                                ' Once Flg reaches 3, no further shifts are tried. Flg is not
-                                ' reset between row pairs.
+                                ' Once Flg reaches 3, no further shifts are tried. Flg is
+                                ' reset for each row pair.
                                 If Flg < 3 Then
                                     GoTo LOOP_1
                                 End If
@@ -159,9 +161,11 @@ LOOP_1:
                 ' Rows with the same column 1 value but a different column 2 value and the same
                 ' start time are staggered in the same way.
                 If LTrim(RTrim(DataGridView2.Rows(J).Cells(1).Value)) = LTrim(RTrim(DataGridView2.Rows(K).Cells(1).Value)) And LTrim(RTrim(DataGridView2.Rows(J).Cells(2).Value)) <> LTrim(RTrim(DataGridView2.Rows(K).Cells(2).Value)) And LTrim(RTrim(DataGridView2.Rows(J).Cells(5).Value)) = LTrim(RTrim(DataGridView2.Rows(K).Cells(5).Value)) Then
+                    If Not IsDate(Trim(DataGridView2.Rows(K).Cells(5).Value)) Then Continue For
                     DTime = Trim(DataGridView2.Rows(K).Cells(5).Value)
                     DTime = DTime.AddMinutes(-1)
                     All_Check(0) = VB.Format(DTime, "HH:mm")
+                    Flg = 0
 LOOP_2:
                     Do While True
                         For I = 0 To Val(Max) - 1
@@ -195,7 +199,7 @@ LOOP_2:
 
     Private Sub DataGridView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         ' On Enter, the value in the row above the current cell is copied into that column for the
-        ' current row and every row below it. On the first row, the index -1 is out of range.
+        ' current row and every row below it. On the first row, nothing is copied.
         If e.KeyChar = Chr(13) Then
             Dim CurRow As Integer
             Dim CurColumn As Integer
@@ -204,6 +208,7 @@ LOOP_2:
             Dim Data1 As String
             Dim J As Integer
             CurRow = DataGridView1.CurrentCell.RowIndex()
+            If CurRow < 1 Then Exit Sub
             CurColumn = DataGridView1.CurrentCell.ColumnIndex()
             MaxRow = DataGridView1.RowCount()
             Data1 = DataGridView1.Rows(CurRow - 1).Cells(CurColumn).Value
@@ -221,6 +226,7 @@ LOOP_2:
             Dim Data1 As String
             Dim J As Integer
             CurRow = DataGridView2.CurrentCell.RowIndex()
+            If CurRow < 1 Then Exit Sub
             CurColumn = DataGridView2.CurrentCell.ColumnIndex()
             MaxRow = DataGridView2.RowCount()
             Data1 = DataGridView2.Rows(CurRow - 1).Cells(CurColumn).Value
