@@ -18,9 +18,9 @@ Partial Public Class BetToroku2
         Dim S1, S2, S3 As String
         Dim S4(40) As String
 
-        ' From here on, any statement that raises an error is skipped and execution goes on with
-        ' the next one. This includes a bad CDate, an unreadable cell or a short row.
-        On Error Resume Next
+        ' From here on, any statement that raises an error ends the import and the user is told.
+        ' This includes a bad CDate, an unreadable cell or a short row.
+        On Error GoTo ImportError
 
         DD(1) = "桐生"
         DD(2) = "戸田"
@@ -80,7 +80,7 @@ Partial Public Class BetToroku2
 
         ' The file type is chosen by whether ".xlsx" appears anywhere in the path. Everything else
         ' is read as comma-separated text.
-        If Val(InStr(fileName, ".xlsx")) = 0 Then
+        If Val(InStr(fileName, ".xlsx", CompareMethod.Text)) = 0 Then
             Dim tfp As New Microsoft.VisualBasic.FileIO.TextFieldParser(
                 fileName,
                 System.Text.Encoding.GetEncoding("shift_jis"))
@@ -172,7 +172,7 @@ Partial Public Class BetToroku2
                         End If
                         GD = 10
                     End If
-                    If Trim(s) <> "" And Val(InStr(s, "R")) > 0 Then
+                    If Trim(s) <> "" And Val(InStr(s, "R")) > 0 And Val(InStr(s, "GR")) = 0 Then
                         ' One-digit races are padded so the key always gets two digits. For
                         ' example, "1R" becomes "01R", while "12R" stays unchanged.
                         If Len(Trim(s)) = 2 Then s = "0" & s
@@ -320,7 +320,7 @@ Partial Public Class BetToroku2
             tfp.Close()
         End If
 
-        If System.IO.File.Exists(fileName) = True And Val(InStr(fileName, ".xlsx")) > 0 Then
+        If System.IO.File.Exists(fileName) = True And Val(InStr(fileName, ".xlsx", CompareMethod.Text)) > 0 Then
             oXls = New Microsoft.Office.Interop.Excel.Application
             oBook = oXls.Workbooks.Open(fileName)
             Dim oSheets As Microsoft.Office.Interop.Excel.Sheets
@@ -397,7 +397,7 @@ Partial Public Class BetToroku2
                         End If
                         GD = 10
                     End If
-                    If Trim(s) <> "" And Val(InStr(s, "R")) > 0 Then
+                    If Trim(s) <> "" And Val(InStr(s, "R")) > 0 And Val(InStr(s, "GR")) = 0 Then
                         If Len(Trim(s)) = 2 Then s = "0" & s
                         S2 = Trim(s)
                     End If
@@ -518,16 +518,33 @@ Partial Public Class BetToroku2
                 End If
             Next
             ' The sheet references are dropped before the workbook is closed and Excel is quit.
+            Mx = Nothing
             oSheet = Nothing
             oSheets = Nothing
             oBook.Close()
             oBook = Nothing
             oXls.Quit()
             oXls = Nothing
+            ' Collecting now finalizes the dropped Excel references, so Excel can exit.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
         End If
         ' The counter advances once per completed import, even if no rows were added. Cancelling
         ' the dialog exits earlier and leaves it unchanged.
         Label1.Text = Val(Label1.Text) + 1
+        Exit Sub
+ImportError:
+        MessageBox.Show("データインポート中にエラーが発生しました。" & vbCrLf & Err.Description, "警告",
+                        MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Resume ImportCleanup
+ImportCleanup:
+        On Error Resume Next
+        If oBook IsNot Nothing Then oBook.Close()
+        If oXls IsNot Nothing Then oXls.Quit()
+        oBook = Nothing
+        oXls = Nothing
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
 End Class
