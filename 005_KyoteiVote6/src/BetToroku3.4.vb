@@ -179,7 +179,7 @@ Partial Public Class BetToroku3
                 Dat(98) = ""
                 Dat(99) = DataGridView2.Rows(i).Cells(90).Value
 
-                For j = 100 To 111
+                For j = 100 To 112
                     Dat(j) = ""
                 Next
 
@@ -452,7 +452,7 @@ Partial Public Class BetToroku3
         If Rst = System.Windows.Forms.DialogResult.Yes Then
 
             ' Only the row of the current cell is removed.
-            DataGridView2.Rows.RemoveAt(DataGridView2.CurrentCell.RowIndex)
+            If DataGridView2.CurrentCell IsNot Nothing Then DataGridView2.Rows.RemoveAt(DataGridView2.CurrentCell.RowIndex)
 
         End If
 
