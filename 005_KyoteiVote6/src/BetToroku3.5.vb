@@ -223,6 +223,7 @@ Partial Public Class BetToroku3
 
             ' The source is the row above the current cell. The current row and every row below it
             ' are overwritten with the same value.
+            If FocusRow < 1 Then Exit Sub
             TYP = DataGridView1.Rows(FocusRow - 1).Cells(FocusCol).Value
 
             For i = FocusRow To MaxRow - 1
@@ -254,6 +255,7 @@ Partial Public Class BetToroku3
 
             ' Same copy as in DataGridView1: the value comes from the row above and is copied from
             ' the current row down.
+            If FocusRow < 1 Then Exit Sub
             TYP = DataGridView3.Rows(FocusRow - 1).Cells(FocusCol).Value
 
             For i = FocusRow To MaxRow - 1
