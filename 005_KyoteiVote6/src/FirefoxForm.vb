@@ -42,11 +42,7 @@ Public Class FirefoxForm
         For Each File In DirArray
             IO.File.Delete(File)
         Next File
-        If IO.File.Exists(Application.StartupPath & "\geckodriver.exe") Then
-            IO.File.Delete(Application.StartupPath & "\geckodriver.exe")
-        End If
 
-        MainTop.TextBox104.Text = Trim(MainTop.TextBox105.Text)
         If Val(Label1.Text) = 32 Then
             Downloads = New Uri("https://github.com/mozilla/geckodriver/releases/download/v" & Trim(MainTop.TextBox105.Text) & "/geckodriver-v" & Trim(MainTop.TextBox105.Text) & "-win32.zip")
             'ダウンロードファイル名
@@ -103,12 +99,18 @@ Public Class FirefoxForm
 
             If IO.File.Exists(Application.StartupPath & "\Temp\geckodriver.exe") Then
                 Dim moveF As String = Application.StartupPath & "\Temp\geckodriver.exe"
+                If IO.File.Exists(Application.StartupPath & "\geckodriver.exe") Then
+                    IO.File.Delete(Application.StartupPath & "\geckodriver.exe")
+                End If
                 IO.File.Move(moveF, Application.StartupPath & "\geckodriver.exe")
+                MainTop.TextBox104.Text = Trim(MainTop.TextBox105.Text)
             End If
             Dim Directory As String = Application.StartupPath & "\Temp"    '削除するフォルダのパス
             System.IO.Directory.Delete(Directory, True)
             Me.Close()
 
+        Else
+            MessageBox.Show(e.Error.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
         Button1.Enabled = True
         Button2.Enabled = False
