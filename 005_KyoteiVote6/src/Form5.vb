@@ -7,6 +7,7 @@ Public Class Form5
         Dim keyNameList As String()
         'レジストリキー
         regkey = Registry.LocalMachine.OpenSubKey(KEY_WIN, False)
+        If regkey Is Nothing Then Exit Sub
 
         'キーに含まれるサブキー一覧を取得
         keyNameList = regkey.GetSubKeyNames()
