@@ -284,6 +284,10 @@ Partial Class HaibunH
             If Val(Label157.Text) > 0 And Val(Label156.Text) > 0 Then Label219.Text = Val(Label157.Text) * Val(Label156.Text) * 100 - (Val(totAm) + (Val(Label10.Text) * 100))
 
             '乗数オッズ
+            Label224.Text = ""
+            Label225.Text = ""
+            Label226.Text = ""
+            Label227.Text = ""
             If System.IO.File.Exists(Drv & "\Vote6\" & Mid(Trim(teisu), 1, 4) & "\" & Mid(Trim(teisu), 5, 2) & "\" & Mid(Trim(teisu), 7, 2) & "OdssList.txt") = True Then
 
 
@@ -304,7 +308,7 @@ Partial Class HaibunH
 
                         ' Each result label holds the combination, two spaces, then the payout.
                         ' The colouring step reads back only the leading combination. If the file
-                        ' or a matching record is missing, these labels keep their previous text.
+                        ' or a matching record is missing, these labels stay empty.
                         Label224.Text = Trim(Ozu.sNfukuSBanAs1) & "  " & Trim(Ozu.sNfukuSHari1)
                         Label225.Text = Trim(Ozu.sNtanSBan1) & "  " & Trim(Ozu.sNtanSHari1)
                         Label226.Text = Trim(Ozu.sSfukuSBan1) & "  " & Trim(Ozu.sSfukuSHari1)
@@ -342,8 +346,8 @@ Partial Class HaibunH
                 If ctl.Tag = "Kaime" And Trim(ctl.text) <> "" Then
                     ' Two-boat types compare against the first 3 characters of the result label
                     ' and three-boat types against the first 5. The Kaime text must be exactly
-                    ' that width to match. A match only ever sets red; nothing here sets another
-                    ' colour.
+                    ' that width to match. Each starts black again and a match sets red.
+                    ctl.ForeColor = Color.Black
                     If Trim(teisu) = "2連複" And Trim(ctl.text) = Strings.Left(Trim(Label224.Text), 3) Then ctl.ForeColor = Color.Red
                     If Trim(teisu) = "2連単" And Trim(ctl.text) = Strings.Left(Trim(Label225.Text), 3) Then ctl.ForeColor = Color.Red
                     If Trim(teisu) = "3連複" And Trim(ctl.text) = Strings.Left(Trim(Label226.Text), 5) Then ctl.ForeColor = Color.Red
