@@ -53,11 +53,13 @@ Public Class UserForm
         MyINETID = CType(_doc.getElementById("Registration"),  _
                           HTMLInputElement)
 
-        'カーソルのフォーカスをIDを入力したい場所に移す
-        MyINETID.focus()
+        If MyINETID IsNot Nothing Then
+            'カーソルのフォーカスをIDを入力したい場所に移す
+            MyINETID.focus()
 
-        'IDの入力場所にIDを入れる
-        MyINETID.value = Trim(GetSetting("MicroSoftB", "Settings", "SirealKyoteiVote6", "1234"))
+            'IDの入力場所にIDを入れる
+            MyINETID.value = Trim(GetSetting("MicroSoftB", "Settings", "SirealKyoteiVote6", "1234"))
+        End If
 
         MyINETID = Nothing
 
@@ -65,11 +67,13 @@ Public Class UserForm
         MyINETID = CType(_doc.getElementById("Registration2"),  _
                           HTMLInputElement)
 
-        'カーソルのフォーカスをIDを入力したい場所に移す
-        MyINETID.focus()
+        If MyINETID IsNot Nothing Then
+            'カーソルのフォーカスをIDを入力したい場所に移す
+            MyINETID.focus()
 
-        'IDの入力場所にIDを入れる
-        MyINETID.value = "不要"
+            'IDの入力場所にIDを入れる
+            MyINETID.value = "不要"
+        End If
 
         MyINETID = Nothing
 
@@ -77,11 +81,13 @@ Public Class UserForm
         MyINETID = CType(_doc.getElementById("Ver"),  _
                           HTMLInputElement)
 
-        'カーソルのフォーカスをIDを入力したい場所に移す
-        MyINETID.focus()
+        If MyINETID IsNot Nothing Then
+            'カーソルのフォーカスをIDを入力したい場所に移す
+            MyINETID.focus()
 
-        'IDの入力場所にIDを入れる
-        MyINETID.value = String.Format(My.Application.Info.Version.ToString)
+            'IDの入力場所にIDを入れる
+            MyINETID.value = String.Format(My.Application.Info.Version.ToString)
+        End If
 
 
         ' When KigenLabel reads 10 the window moves to a fixed spot instead of staying centred
