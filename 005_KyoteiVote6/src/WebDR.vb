@@ -39,11 +39,6 @@ Public Class WebDR
             System.IO.File.Delete(stFileName)
         Next
 
-        If System.IO.File.Exists(Application.StartupPath & "\WebDriver.dll") Then
-            System.IO.File.Delete(Application.StartupPath & "\WebDriver.dll")
-
-        End If
-
         fileName = Application.StartupPath & "\Temp\SeleniumWebDriver.zip" 'ダウンロードするファイル名
         Dim url As New Uri("https://www.nuget.org/api/v2/package/Selenium.WebDriver/") 'ファイルのURL
 
@@ -84,7 +79,7 @@ Public Class WebDR
             Me.Close()
 
         ElseIf e.Error IsNot Nothing Then
-
+            MessageBox.Show(e.Error.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
 
 
@@ -96,6 +91,9 @@ Public Class WebDR
             If File.Exists(Application.StartupPath & "\Temp\lib\netstandard2.0\WebDriver.dll") Then
                 Dim fileName As String = Application.StartupPath & "\Temp\lib\netstandard2.0\WebDriver.dll"
                 '移動元と移動先の指定をすると上の階層へ移動(切り取り)してくれる
+                If File.Exists(Application.StartupPath & "\WebDriver.dll") Then
+                    File.Delete(Application.StartupPath & "\WebDriver.dll")
+                End If
                 File.Move(fileName, Application.StartupPath & "\WebDriver.dll")
 
             End If
@@ -117,6 +115,13 @@ Public Class WebDR
 
     Private Sub WebDR_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         MainTop.ComboBox62.Text = "4.Microsoft Edge"
+        If downloadClient IsNot Nothing Then
+            RemoveHandler downloadClient.DownloadProgressChanged, AddressOf downloadClient_DownloadProgressChanged
+            RemoveHandler downloadClient.DownloadFileCompleted, AddressOf downloadClient_DownloadFileCompleted
+            downloadClient.CancelAsync()
+            downloadClient.Dispose()
+            downloadClient = Nothing
+        End If
 
 
     End Sub
