@@ -57,12 +57,6 @@ Public Class Win7DR
             '一時フォルダに同様のファイルが存在する時は削除する
             System.IO.File.Delete(f)
         Next
-        If (System.IO.File.Exists(Application.StartupPath & "\WebDriver.dll")) Then
-            System.IO.File.Delete(Application.StartupPath & "\WebDriver.dll")
-        End If
-        If (System.IO.File.Exists(Application.StartupPath & "\msedgedriver.exe")) Then
-            System.IO.File.Delete(Application.StartupPath & "\msedgedriver.exe")
-        End If
         If (N = 32) Then
             'ダウンロードするファイルの名前
             fileName = Application.StartupPath & "\Temp\Windows7DR32.lzh"
@@ -130,6 +124,7 @@ Public Class Win7DR
             Me.Close()
         ElseIf (Not (e.Error Is Nothing)) Then
             'エラーが発生した
+            MessageBox.Show(e.Error.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             'ダウンロードが成功した
             MessageBox.Show("ダウンロードが完了しました。", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -137,11 +132,23 @@ Public Class Win7DR
             Dim CMD As String
 
             If (N = 32) Then
-                CMD = "e -n -jc " & Application.StartupPath & "\Temp\Windows7DR32.lzh " & Application.StartupPath & "\"
+                CMD = "e -n -jc """ & Application.StartupPath & "\Temp\Windows7DR32.lzh"" """ & Application.StartupPath & "\"""
             Else
-                CMD = "e -n -jc " & Application.StartupPath & "\Temp\Windows7DR64.lzh " & Application.StartupPath & "\"
+                CMD = "e -n -jc """ & Application.StartupPath & "\Temp\Windows7DR64.lzh"" """ & Application.StartupPath & "\"""
             End If
-            Unlha(Me.Handle, CMD, str, 256)
+            ' The archive is extracted beside the program, so the drivers there go only now.
+            If (System.IO.File.Exists(Application.StartupPath & "\WebDriver.dll")) Then
+                System.IO.File.Delete(Application.StartupPath & "\WebDriver.dll")
+            End If
+            If (System.IO.File.Exists(Application.StartupPath & "\msedgedriver.exe")) Then
+                System.IO.File.Delete(Application.StartupPath & "\msedgedriver.exe")
+            End If
+            If (Unlha(Me.Handle, CMD, str, 256) <> 0) Then
+                MessageBox.Show("解凍に失敗しました。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Button1.Enabled = True
+                Button2.Enabled = False
+                Return
+            End If
             If (System.IO.File.Exists(Application.StartupPath & "\Temp\WebDriver.dll")) Then
                 Dim s As String = Application.StartupPath & "\Temp\WebDriver.dll"
                 IO.File.Move(s, Application.StartupPath & "\WebDriver.dll")
