@@ -71,6 +71,7 @@ Partial Public Class Bangumi
         If MainTop.ListView1.Items.Count > 0 Then
             MainTop.ListView1.Items.Clear()
         End If
+        ListView1.Items.Clear()
 
         '▼共通/現状.データファイルの検索範囲にプログレスバーを設定する(1)
         ProgressBar1.Minimum = 0
@@ -135,6 +136,8 @@ Partial Public Class Bangumi
         Dim cntByte As Integer
         ProgressBar1.Value = 10
         While (True)
+            ' A read that fails (no download) leaves -1, which ends the copy.
+            cntByte = -1
             cntByte = resStream.ReadByte()
             If (cntByte = -1) Then
                 Exit While
@@ -260,6 +263,7 @@ Partial Public Class Bangumi
                 ' time, converted to half-width.
                 sTime.Text = StrConv(Mid(sLineA, iLenA - 2, 5), vbNarrow, 0)
                 pp = 0
+                ListView6.Items.Clear()
                 SbTitol.Text = Trim(Mid(sLineA, 1, 15))
                 If InStr(sLineA, "進入固定", CompareMethod.Text) > 0 Then
                     Label43.Text = "進入固定"

@@ -112,6 +112,8 @@ Partial Public Class Bangumi
         Dim intByte As Integer
 
         Do
+            ' A read that fails (no download) leaves -1, which ends the copy.
+            intByte = -1
             intByte = strmData.ReadByte
             If intByte = -1 Then Exit Do
             strmWork.WriteByte(Convert.ToByte(intByte))
@@ -254,6 +256,7 @@ Partial Public Class Bangumi
                     dd(2) = Trim(Mid(myLine, Rcnt - 3, 6))
 
                     Lcnt = 0
+                    Array.Clear(dd, 3, 6)
 
                     If InStr(myLine, "１Ｒ", CompareMethod.Text) > 0 Then
                         Label42.Text = Trim(Bcod.Text) & "01"
