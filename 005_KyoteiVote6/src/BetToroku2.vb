@@ -213,7 +213,7 @@ Partial Public Class BetToroku2
     End Sub
     Private Sub 削除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 削除ToolStripMenuItem.Click
         If MessageBox.Show("削除しますか?", "データ確認", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
-            DataGridView2.Rows.RemoveAt(DataGridView2.CurrentCell.RowIndex)
+            If DataGridView2.CurrentCell IsNot Nothing Then DataGridView2.Rows.RemoveAt(DataGridView2.CurrentCell.RowIndex)
         End If
     End Sub
     Private Sub すべて削除ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles すべて削除ToolStripMenuItem.Click
