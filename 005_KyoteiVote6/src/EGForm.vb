@@ -84,6 +84,13 @@ Public Class EGForm
     Private Sub EGForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' This runs on every close, whatever the download outcome.
         MainTop.ComboBox62.Text = "4.Microsoft Edge"
+        If downloadClient IsNot Nothing Then
+            RemoveHandler downloadClient.DownloadProgressChanged, AddressOf downloadClient_DownloadProgressChanged
+            RemoveHandler downloadClient.DownloadFileCompleted, AddressOf downloadClient_DownloadFileCompleted
+            downloadClient.CancelAsync()
+            downloadClient.Dispose()
+            downloadClient = Nothing
+        End If
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -104,16 +111,6 @@ Public Class EGForm
         For Each FFN As String In FD
             File.Delete(FFN)
         Next
-        'ファイルがあるときのみ効く
-        If File.Exists(Application.StartupPath & "\msedgedriver.exe") = True Then
-            ' From here until the move in the completion handler, no driver sits beside the
-            ' application.
-            File.Delete(Application.StartupPath & "\msedgedriver.exe")
-        End If
-        '##########
-        'Eageバージョンをメインフォームにセット
-        MainTop.TextBox99.Text = Trim(Me.Label2.Text)
-
         '#############################
         'ファイル保存先
         fileName = ""
@@ -151,8 +148,10 @@ Public Class EGForm
     'ダウンロード中の処理
     Private Sub downloadClient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
         'プログレスバーに値を設定
-        Me.ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
-        Me.ProgressBar1.Value = CInt(e.BytesReceived)
+        If e.TotalBytesToReceive > 0 Then
+            Me.ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
+            Me.ProgressBar1.Value = CInt(e.BytesReceived)
+        End If
         'ラベルに値を設定
         Me.Label4.Text = e.TotalBytesToReceive & " byte 中 " & _
                          e.BytesReceived & " byte 完了 "
@@ -166,7 +165,7 @@ Public Class EGForm
             Me.Close()
 
         ElseIf e.Error IsNot Nothing Then
-
+            MessageBox.Show(e.Error.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             MessageBox.Show("ダウンロードが完了しました。", "警告", MessageBoxButtons.OK, MessageBoxIcon.Information)
             '解凍する
@@ -188,8 +187,14 @@ Public Class EGForm
             'msedgedriver.exeの移動
             If File.Exists(Application.StartupPath & "\Temp\msedgedriver.exe") = True Then
                 Dim foo As String = Application.StartupPath & "\Temp\msedgedriver.exe"
-                ' File.Move throws if the target exists; it was deleted when the download started.
+                ' File.Move throws if the target exists, so the installed driver goes first.
+                'ファイルがあるときのみ効く
+                If File.Exists(Application.StartupPath & "\msedgedriver.exe") = True Then
+                    File.Delete(Application.StartupPath & "\msedgedriver.exe")
+                End If
                 File.Move(foo, Application.StartupPath & "\msedgedriver.exe")
+                'Eageバージョンをメインフォームにセット
+                MainTop.TextBox99.Text = Trim(Me.Label2.Text)
 
             End If
             'Tempの中にいるドライバーを解凍して親に移し後Temp削除

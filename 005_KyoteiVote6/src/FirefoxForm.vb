@@ -20,6 +20,13 @@ Public Class FirefoxForm
 
     Private Sub FirefoxForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         MainTop.ComboBox62.Text = "3.Firefox"
+        If downloadClient IsNot Nothing Then
+            RemoveHandler downloadClient.DownloadProgressChanged, AddressOf downloadClient_DownloadProgressChanged
+            RemoveHandler downloadClient.DownloadFileCompleted, AddressOf downloadClient_DownloadFileCompleted
+            downloadClient.CancelAsync()
+            downloadClient.Dispose()
+            downloadClient = Nothing
+        End If
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -77,8 +84,10 @@ Public Class FirefoxForm
     End Sub
 
     Private Sub downloadClient_DownloadProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
-        ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
-        ProgressBar1.Value = CInt(e.BytesReceived)
+        If e.TotalBytesToReceive > 0 Then
+            ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
+            ProgressBar1.Value = CInt(e.BytesReceived)
+        End If
         Label4.Text = CStr(e.TotalBytesToReceive) & " byte 中 " & CStr(e.BytesReceived) & " byte 完了 "
         Label6.Text = CStr(e.ProgressPercentage) & " % 完了"
     End Sub

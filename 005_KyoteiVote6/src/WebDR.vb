@@ -62,8 +62,10 @@ Public Class WebDR
     End Sub
 
     Private Sub downloadClient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
-        ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
-        ProgressBar1.Value = CInt(e.BytesReceived)
+        If e.TotalBytesToReceive > 0 Then
+            ProgressBar1.Maximum = CInt(e.TotalBytesToReceive)
+            ProgressBar1.Value = CInt(e.BytesReceived)
+        End If
 
         Label4.Text = CType(e.TotalBytesToReceive, String) & " byte 中 " & CType(e.BytesReceived, String) & " byte 完了 "
 

@@ -105,11 +105,13 @@ Public Class Win7DR
     End Sub
 
     Private Sub downloadClient_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)
-        'ProgressBar1の最大値を変更
-        ProgressBar1.Maximum = CType(e.TotalBytesToReceive, System.Int32)
+        If e.TotalBytesToReceive > 0 Then
+            'ProgressBar1の最大値を変更
+            ProgressBar1.Maximum = CType(e.TotalBytesToReceive, System.Int32)
 
-        'ProgressBar1の値を変更
-        ProgressBar1.Value = CType(e.BytesReceived, System.Int32)
+            'ProgressBar1の値を変更
+            ProgressBar1.Value = CType(e.BytesReceived, System.Int32)
+        End If
 
         'Labelに表示
         Label4.Text = e.TotalBytesToReceive & " byte 中 " & e.BytesReceived & " byte 完了 "
@@ -173,5 +175,12 @@ Public Class Win7DR
 
     Private Sub Win7DR_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         MainTop.ComboBox62.Text = "4.Microsoft Edge"
+        If downloadClient IsNot Nothing Then
+            RemoveHandler downloadClient.DownloadProgressChanged, AddressOf downloadClient_DownloadProgressChanged
+            RemoveHandler downloadClient.DownloadFileCompleted, AddressOf downloadClient_DownloadFileCompleted
+            downloadClient.CancelAsync()
+            downloadClient.Dispose()
+            downloadClient = Nothing
+        End If
     End Sub
 End Class
