@@ -97,6 +97,8 @@ Public Class BangumiTests
     Sub ProgrammeImportWritesRecordsAndRaceList()
         Top.Label2.Text = "2024/04/15"
         Dim f = ImportProgramme()
+        ' A second run lists the day once.
+        f.Button1.PerformClick()
         Assert.Equal(5, f.ListView1.Items.Count)
         Assert.True(f.Label4.Visible)
         f.Close()
@@ -110,6 +112,16 @@ Public Class BangumiTests
         Assert.Equal({4326, 42, 52, 25, 61}, {r.sTban(6), r.sAge(6), r.sWait(6), r.sMtNo(6), r.sBtNo(6)})
         Assert.Equal({"峰　竜太", "佐賀", "A1", "5"}, {r.sName(6), r.sHome(6), r.sKyu(6), r.sNowNo5(6)}.Select(AddressOf Trim))
         Assert.Equal(New Single() {6, 40, 6, 40, 0, 30}, {r.sZshoritu(6), r.sZfukuritu(6), r.sTshoritu(6), r.sTfukuritu(6), r.sMtFkuritu(3), r.sBtFkuritu(6)})
+    End Sub
+
+    ' A day the server lacks: the failed download ends the run with nothing listed.
+    <Fact>
+    Sub ProgrammeImportOfAMissingDayEnds()
+        Dim f = Open()
+        f.DateTimePicker1.Value = #4/17/2024#
+        f.Button1.PerformClick()
+        Assert.Equal(0, f.ListView1.Items.Count)
+        f.Close()
     End Sub
 
     ' A rate column counts only when no boat has 0 in it; the sum is divided by 2.5, 3 or 3.5 when the

@@ -102,11 +102,12 @@ Public Class DriverTests
         Ui.Serve("msedgedriver.azureedge.net", "120.0.2210.91/edgedriver_win" & bits & ".zip", New Byte(20000000) {})
         Dim f = Edge("120.0.2210.91")
         Assert.True(f.Label9.Visible)
+        File.WriteAllText(Path.Combine(Application.StartupPath, "msedgedriver.exe"), "installed")
         f.Button7.PerformClick()
         f.Button6.PerformClick()
         WaitFor(Function() f.IsDisposed)
         Assert.True(f.IsDisposed)
-        Assert.False(Beside("msedgedriver.exe"))
+        Assert.True(Beside("msedgedriver.exe"))
     End Sub
 
     <Fact>

@@ -28,10 +28,13 @@ Public Class UpdaterTests
     <Fact>
     Sub CancelledUpdateDropsThePartialArchive()
         Ui.Serve("download.example", "vote6/KyoteiVote6UP.lzh", New Byte(20000000) {})
+        File.WriteAllText(installed, "installed")
         Dim f = Start()
         f.Button6.PerformClick()
         DriverTests.WaitFor(Function() f.IsDisposed)
         Assert.True(f.IsDisposed)
-        Assert.False(File.Exists(archive) Or File.Exists(installed))
+        Assert.False(File.Exists(archive))
+        Assert.Equal("installed", File.ReadAllText(installed))
+        File.Delete(installed)
     End Sub
 End Class
