@@ -1,4 +1,0 @@
-Partial Class GrTHyji
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class SetrogForm
-    Inherits System.Windows.Forms.Form
-
-End Class
