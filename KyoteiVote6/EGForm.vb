@@ -186,13 +186,13 @@ Public Class EGForm
             End If
             'msedgedriver.exeの移動
             If File.Exists(Application.StartupPath & "\Temp\msedgedriver.exe") = True Then
-                Dim foo As String = Application.StartupPath & "\Temp\msedgedriver.exe"
+                Dim newDriver As String = Application.StartupPath & "\Temp\msedgedriver.exe"
                 ' File.Move throws if the target exists, so the installed driver goes first.
                 'ファイルがあるときのみ効く
                 If File.Exists(Application.StartupPath & "\msedgedriver.exe") = True Then
                     File.Delete(Application.StartupPath & "\msedgedriver.exe")
                 End If
-                File.Move(foo, Application.StartupPath & "\msedgedriver.exe")
+                File.Move(newDriver, Application.StartupPath & "\msedgedriver.exe")
                 'Eageバージョンをメインフォームにセット
                 MainTop.TextBox99.Text = Trim(Me.Label2.Text)
 
