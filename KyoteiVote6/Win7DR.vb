@@ -61,7 +61,7 @@ Public Class Win7DR
             'ダウンロードするファイルの名前
             fileName = Application.StartupPath & "\Temp\Windows7DR32.lzh"
             'ダウンロードするファイルのURI
-            Dim target As New Uri("http://files.example/drivers/Windows7DR32.lzh")
+            Dim target As New Uri("https://files.example/drivers/Windows7DR32.lzh")
 
             If (downloadClient Is Nothing) Then
 
@@ -80,7 +80,7 @@ Public Class Win7DR
             'ダウンロードするファイルの名前
             fileName = Application.StartupPath & "\Temp\Windows7DR64.lzh"
             'ダウンロードするファイルのURI
-            Dim target As New Uri("http://files.example/drivers/Windows7DR64.lzh")
+            Dim target As New Uri("https://files.example/drivers/Windows7DR64.lzh")
 
             If (downloadClient Is Nothing) Then
 

@@ -55,7 +55,7 @@ Public Class Form1
         Next
 
         'ダウンロードするファイルのURL
-        ZIP_DownLoadUrl = "http://download.example/vote6/KyoteiVote6UP.lzh"
+        ZIP_DownLoadUrl = "https://download.example/vote6/KyoteiVote6UP.lzh"
 
         ZipPath = strdrive & "\Vote6\Temp\KyoteiVote6UP.lzh"
 
@@ -130,7 +130,7 @@ Public Class Form1
         fileName = strdrive & "\Vote6\Temp\KyoteiVote6UP.lzh"
 
         'ダウンロードするファイルのURL
-        uri = New System.Uri("http://download.example/vote6/KyoteiVote6UP.lzh")
+        uri = New System.Uri("https://download.example/vote6/KyoteiVote6UP.lzh")
 
         If downloadClient Is Nothing Then
             downloadClient = New WebClient
