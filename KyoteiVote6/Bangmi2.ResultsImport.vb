@@ -7,9 +7,9 @@ Partial Public Class Bangmi2
     Inherits System.Windows.Forms.Form
 #Region "Variables"
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Every runtime error is skipped silently and execution moves to the next statement. Any
-        ' a() slot or record a failed statement should have set keeps its old value.
-        On Error Resume Next
+        ' Any runtime error jumps to ErrHandler, which stops the import, so no race is stored
+        ' with a failed statement's old values and the data files are kept; the error is shown.
+        On Error GoTo ErrHandler
         Me.TopMost = True
         '=======================================================
         Dim Dr As String
@@ -638,6 +638,10 @@ Partial Public Class Bangmi2
             MainTop.Label18.Text = Val(MainTop.Label18.Text) + 1
             FanT()
         End If
+        Exit Sub
+ErrHandler:
+        ProgressBar1.Visible = False
+        MsgBox(Err.Description)
     End Sub
 
 #End Region

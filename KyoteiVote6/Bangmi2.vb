@@ -44,10 +44,9 @@ Partial Public Class Bangmi2
         Dim ZenFuku(6) As Single
         Dim TZenFuku(6) As Single
 
-        ' A failed download, a missing file or a non-numeric field does not stop the handler. The
-        ' failing statement is skipped, and the next one runs with whatever values are already
-        ' set.
-        On Error Resume Next
+        ' A failed download, a missing file or a non-numeric field jumps to ErrHandler, which
+        ' stops the handler and shows the error.
+        On Error GoTo ErrHandler
 
         TopMost = True
 
@@ -914,7 +913,10 @@ Partial Public Class Bangmi2
             Call Button2_Click(Me, System.EventArgs.Empty)
 
         End If
-
+        Exit Sub
+ErrHandler:
+        ProgressBar1.Visible = False
+        MsgBox(Err.Description)
     End Sub
 
 End Class

@@ -10,10 +10,9 @@ Partial Public Class Bangumi
     ''' list under \Vote6\yyyy\MM\ on the program's drive.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Any runtime error resumes at the next statement, so the steps below keep going after a
-        ' failed download or conversion; the File.Exists test on the extracted text is the point
-        ' that ends a run with nothing to read.
-        On Error Resume Next
+        ' Any runtime error jumps to ErrHandler, so a failed download or conversion stops the
+        ' steps below and is shown.
+        On Error GoTo ErrHandler
 
         ' Slots 1 to 6 hold each boat's score and slot 7 holds their average; slot 0 is unused.
         Dim fgoukei(7) As Single
@@ -136,7 +135,7 @@ Partial Public Class Bangumi
         Dim cntByte As Integer
         ProgressBar1.Value = 10
         While (True)
-            ' A read that fails (no download) leaves -1, which ends the copy.
+            ' -1 marks the end of the download; a read that fails jumps to ErrHandler.
             cntByte = -1
             cntByte = resStream.ReadByte()
             If (cntByte = -1) Then
@@ -818,7 +817,10 @@ Partial Public Class Bangumi
         End If
 
         Label4.Visible = True
-
+        Exit Sub
+ErrHandler:
+        ProgressBar1.Visible = False
+        MsgBox(Err.Description)
     End Sub
 
 End Class

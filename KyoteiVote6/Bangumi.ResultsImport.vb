@@ -8,7 +8,9 @@ Partial Public Class Bangumi
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        On Error Resume Next
+        ' Any error from here on jumps to ErrHandler, so a failed download, extraction, file
+        ' access or parse stops the later steps and is shown.
+        On Error GoTo ErrHandler
 
         Me.TopMost = True
         Label4.Visible = False
@@ -112,7 +114,7 @@ Partial Public Class Bangumi
         Dim intByte As Integer
 
         Do
-            ' A read that fails (no download) leaves -1, which ends the copy.
+            ' -1 marks the end of the download; a read that fails jumps to ErrHandler.
             intByte = -1
             intByte = strmData.ReadByte
             If intByte = -1 Then Exit Do
@@ -608,7 +610,10 @@ Partial Public Class Bangumi
             Label4.Visible = True
 
         End If
-
+        Exit Sub
+ErrHandler:
+        ProgressBar1.Visible = False
+        MsgBox(Err.Description)
     End Sub
 
 End Class

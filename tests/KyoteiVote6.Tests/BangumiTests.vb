@@ -114,13 +114,18 @@ Public Class BangumiTests
         Assert.Equal(New Single() {6, 40, 6, 40, 0, 30}, {r.sZshoritu(6), r.sZfukuritu(6), r.sTshoritu(6), r.sTfukuritu(6), r.sMtFkuritu(3), r.sBtFkuritu(6)})
     End Sub
 
-    ' A day the server lacks: the failed download ends the run with nothing listed.
+    ' A day the server lacks: each failed download ends its run, shows the error and not 完了.
     <Fact>
-    Sub ProgrammeImportOfAMissingDayEnds()
+    Sub ImportsOfAMissingDayEndWithTheError()
         Dim f = Open()
+        Answer(DialogResult.OK)
         f.DateTimePicker1.Value = #4/17/2024#
         f.Button1.PerformClick()
         Assert.Equal(0, f.ListView1.Items.Count)
+        f.DateTimePicker2.Value = #4/17/2024#
+        f.Button5.PerformClick()
+        Assert.Equal(2, Seen.Count)
+        Assert.False(f.Label4.Visible)
         f.Close()
     End Sub
 
