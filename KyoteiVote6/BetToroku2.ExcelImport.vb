@@ -343,6 +343,7 @@ Partial Public Class BetToroku2
             For Q = 1 To ii
 
                 Gp = 1
+                Cvete = 0
                 S1 = ""
                 S2 = ""
                 TimeBS = ""
@@ -429,8 +430,10 @@ Partial Public Class BetToroku2
                     ' The Excel path stops reading the row once 40 combinations are held, which is
                     ' all that S4 and the grid layout can carry.
                     If Gp > 40 Then Exit For
+                    ' A number-led cell gives the group only while the row has none, so a race or
+                    ' combination cell after the group cell leaves it.
                     If GD = 0 And Val(s) > 0 And Val(InStr(s, "Gr")) = 0 And Val(InStr(s, "gr")) = 0 And
-                    Val(InStr(s, "GR")) = 0 Then Cvete = Mid(Trim(s), 1, 2)
+                    Val(InStr(s, "GR")) = 0 And Val(Cvete) = 0 Then Cvete = Mid(Trim(s), 1, 2)
                     If Trim(s) <> "" Then
                         If Val(InStr(s, "Gr")) > 0 Or Val(InStr(s, "gr")) > 0 Or
         Val(InStr(s, "GR")) > 0 Then Cvete = Mid(Trim(s), 3, 2)

@@ -72,7 +72,7 @@ Public Class BetToroku2Tests
         Using z As New ICSharpCode.SharpZipLib.Zip.ZipOutputStream(File.Create(p))
             Dim parts = {"xl/workbook.xml", "<workbook " & ns & "spreadsheetml/2006/main"" xmlns:r=""http://schemas.openxmlformats.org/officeDocument/2006/relationships""><sheets><sheet name=""S"" sheetId=""1"" r:id=""s1""/></sheets></workbook>",
                               "xl/_rels/workbook.xml.rels", "<Relationships " & ns & "package/2006/relationships""><Relationship Id=""s1"" Type=""http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>",
-                              "xl/worksheets/sheet1.xml", "<worksheet " & ns & "spreadsheetml/2006/main""><sheetData>" & cells({"住之江", "12R", "3連単", "123", "1-4-5", "Gr05"}) & cells({"びわこ", "1R", "3連単", "123"}) & "</sheetData></worksheet>"}
+                              "xl/worksheets/sheet1.xml", "<worksheet " & ns & "spreadsheetml/2006/main""><sheetData>" & cells({"住之江", "12R", "3連単", "123", "1-4-5", "Gr05"}) & cells({"びわこ", "1R", "3連単", "123"}) & cells({"住之江", "Gr06", "12R", "2連単", "13"}) & "</sheetData></worksheet>"}
             For i = 0 To parts.Length - 1 Step 2
                 z.PutNextEntry(New ICSharpCode.SharpZipLib.Zip.ZipEntry(parts(i)))
                 Dim b = Text.Encoding.UTF8.GetBytes(parts(i + 1))
@@ -81,8 +81,10 @@ Public Class BetToroku2Tests
         End Using
         Dim f = Open()
         Import(f, p)
-        Assert.Equal(1, f.DataGridView2.RowCount)
+        Assert.Equal(2, f.DataGridView2.RowCount)
         Assert.Equal("001-05|12 住之江|12R|16:40|3連単|1-2-3|1-4-5", Row(f, 0, 0, 2, 3, 4, 6, 10, 12))
+        ' A group cell before the race keeps its group.
+        Assert.Equal("002-06|1-3", Row(f, 1, 0, 10))
         f.Close()
     End Sub
 
