@@ -522,6 +522,7 @@ LP1:
                     tm = CDate(Trim(DataGridView2.Rows(pos).Cells(5).Value))
                     tm = tm.AddMinutes(-1)
                     work = Format(tm, "HH:mm")
+                    shiftCnt = 0
 200:
                     ' If another group already sits at the new time, the time steps back a further
                     ' 2, then 3, then 4 minutes, and the search restarts at label 200. For
@@ -531,10 +532,8 @@ LP1:
                         Trim(DataGridView2.Rows(pos).Cells(1).Value) And
                             Trim(DataGridView2.Rows(mdx).Cells(5).Value) = Trim(work) Then
                             tm = CDate(Trim(DataGridView2.Rows(mdx).Cells(5).Value))
-                            ' shiftCnt is shared by every pair and by both clash checks, and it is
-                            ' not reset here. The extra 2, 3 and 4 minute steps are each used at
-                            ' most once per click, and after that a clash keeps only the
-                            ' one-minute move.
+                            ' shiftCnt starts at 0 for each clash, so every clash can use the
+                            ' extra 2, 3 and 4 minute steps once each.
                             If shiftCnt = 0 Then tm = tm.AddMinutes(-2)
                             If shiftCnt = 1 Then tm = tm.AddMinutes(-3)
                             If shiftCnt = 2 Then tm = tm.AddMinutes(-4)
@@ -558,6 +557,7 @@ LP1:
                     tm = CDate(Trim(DataGridView2.Rows(pos).Cells(5).Value))
                     tm = tm.AddMinutes(-1)
                     work = Format(tm, "HH:mm")
+                    shiftCnt = 0
 300:
                     For mdx = 0 To Val(rowCount) - 1
                         If Trim(DataGridView2.Rows(mdx).Cells(1).Value) <> _

@@ -239,12 +239,11 @@ Partial Public Class BetToroku3
             ' Every record is read, using 1-based Random-mode record numbers.
             For Fln = 1 To Vmai Step 1
                 FileGet(hCafe, bidBufer, Fln)
-                ' A record whose date differs from the first 10 characters of Label2 ends
-                ' Load at once. The grid loading below is then skipped too, and both grids stay as
-                ' the designer left them.
+                ' A record whose date differs from the first 10 characters of Label2 ends the
+                ' reading of the list. The grid loading below still runs.
                 If Trim(bidBufer.sDate) <> Mid(Trim(MainTop.Label2.Text), 1, 10) Then
                     FileClose(hCafe)
-                    Exit Sub
+                    Exit For
                 End If
                 ' Only entries for race "01R" are added to the first pick list.
                 If Trim(bidBufer.sRace) = "01R" Then
