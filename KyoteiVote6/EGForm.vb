@@ -39,13 +39,14 @@ Public Class EGForm
         Label7.Text = Microsoft.VisualBasic.Left(Trim(Me.Label2.Text), 10)
         ' Button4 reads Label7, so Label7 must be filled before this call.
         Button4_Click(Me, System.EventArgs.Empty)
-        ' Dots are removed so each version compares as one number, e.g. "120.0.2210.91" becomes
-        ' 1200221091; this only ranks correctly when both versions have the same segment lengths.
-        CboAry(1) = Replace(TextBox99.Text, ".", "")
-        CboAry(2) = Replace(TextBox1.Text, ".", "")
-        ' An empty TextBox1 gives Val 0, so Label9 (no update needed) is shown when the page gave
-        ' no match.
-        If Val(CboAry(1)) < Val(CboAry(2)) Then
+        ' The versions compare segment by segment, so "119.0.2151.105" ranks below "120.0.2210.91".
+        CboAry(1) = Trim(TextBox99.Text)
+        CboAry(2) = Trim(TextBox1.Text)
+        Dim installed As Version = Nothing, latest As Version = Nothing
+        Version.TryParse(CboAry(1), installed)
+        ' An empty TextBox1 gives no version, so Label9 (no update needed) is shown when the page
+        ' gave no match; an empty TextBox99 counts as older than any version.
+        If Version.TryParse(CboAry(2), latest) AndAlso (installed Is Nothing OrElse installed < latest) Then
             Label9.Visible = False
         Else
             Label9.Visible = True
@@ -57,9 +58,15 @@ Public Class EGForm
         Dim req As HttpWebRequest =
         CType(WebRequest.Create("https://developer.microsoft.com/ja-jp/microsoft-edge/tools/webdriver/"),
                   HttpWebRequest)
-        ' GetResponse throws on a network failure or an HTTP error status, and nothing here
-        ' catches it.
-        Dim res As HttpWebResponse = CType(req.GetResponse(), HttpWebResponse)
+        ' GetResponse throws on a network failure or an HTTP error status: the error is shown and
+        ' TextBox1 stays empty.
+        Dim res As HttpWebResponse
+        Try
+            res = CType(req.GetResponse(), HttpWebResponse)
+        Catch ex As WebException
+            MessageBox.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         Dim enc = System.Text.Encoding.GetEncoding("euc-jp")
         Dim myStream As IO.Stream = res.GetResponseStream()
         Dim sr As New IO.StreamReader(myStream, enc)
@@ -73,8 +80,8 @@ Public Class EGForm
         If InStr(html, Trim(ver)) > 0 Then
             'ドライバーのバージョンの書かれている箇所を1バイト目から検索して抽出
             sIni = Val(InStr(html, Trim(ver)))
-            'バージョンの左端から13ケタを抜き出し
-            TextBox1.Text = Mid(html, sIni, 13)
+            'バージョンの左端から数字と点の続く所までを抜き出し
+            TextBox1.Text = System.Text.RegularExpressions.Regex.Match(Mid(html, sIni), "^\d+(\.\d+)*").Value
         End If
 
 

@@ -76,9 +76,9 @@ Public Class DriverTests
         Assert.Equal("3.Firefox", top.ComboBox62.Text)
     End Sub
 
-    Private Function Edge(installed As String) As EGForm
+    Private Function Edge(installed As String, Optional latest As String = "120.0.2210.91") As EGForm
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\Microsoft\Edge\BLBeacon", "Version", "120.0.2210.91")
-        Ui.Serve("developer.microsoft.com", "ja-jp/microsoft-edge/tools/webdriver/index.html", Text.Encoding.ASCII.GetBytes("<td>Version: 120.0.2210.91: x64</td>"))
+        Ui.Serve("developer.microsoft.com", "ja-jp/microsoft-edge/tools/webdriver/index.html", Text.Encoding.ASCII.GetBytes("<td>Version: " & latest & ": x64</td>"))
         top.TextBox99.Text = installed
         top.EGFormMenu.PerformClick()
         Return Application.OpenForms.OfType(Of EGForm).Single()
@@ -87,7 +87,8 @@ Public Class DriverTests
     <Fact>
     Sub EdgeDriverUpdateIsInstalledAndItsVersionKept()
         Ui.Serve("msedgedriver.azureedge.net", "120.0.2210.91/edgedriver_win" & bits & ".zip", Zip("msedgedriver.exe", "Driver_Notes/credits.html"))
-        Dim f = Edge("119.0.2151.97")
+        ' Its last segment has more digits than the latest's: the versions still rank by segment.
+        Dim f = Edge("119.0.2151.105")
         Assert.Equal("120.0.2210.91", f.TextBox1.Text)
         Assert.False(f.Label9.Visible)
         f.Button7.PerformClick()
@@ -108,6 +109,24 @@ Public Class DriverTests
         WaitFor(Function() f.IsDisposed)
         Assert.True(f.IsDisposed)
         Assert.True(Beside("msedgedriver.exe"))
+    End Sub
+
+    ' A latest version whose last segment has three digits is read whole and offered.
+    <Fact>
+    Sub EdgeDriverVersionIsReadWhole()
+        Dim f = Edge("120.0.2210.91", "120.0.2210.133")
+        Assert.Equal("120.0.2210.133", f.TextBox1.Text)
+        Assert.False(f.Label9.Visible)
+        f.Close()
+    End Sub
+
+    ' Without the driver page the form still opens, after showing the error.
+    <Fact>
+    Sub EdgeFormOpensWithoutTheDriverPage()
+        File.Delete(Path.Combine(Environment.GetEnvironmentVariable("VOTE6_WEBROOT"), "developer.microsoft.com/ja-jp/microsoft-edge/tools/webdriver/index.html"))
+        top.EGFormMenu.PerformClick()
+        Application.OpenForms.OfType(Of EGForm).Single().Close()
+        Assert.Equal(1, Ui.Seen.Count)
     End Sub
 
     <Fact>
